@@ -5,13 +5,6 @@ Partial Public Class Expo8
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' SetLastError lets Marshal.GetLastWin32Error report the cause when this returns False.
-    ''' </summary>
-    <DllImport("user32.dll", SetLastError:=True)> _
-    Private Shared Function SetWindowPos(ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As UInt32) As Boolean
-    End Function
-
-    ''' <summary>
     ''' Clicking a task label reveals its input box and puts the cursor in it. Disabling the label
     ''' first makes the reveal happen only once.
     ''' </summary>
