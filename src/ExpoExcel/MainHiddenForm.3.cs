@@ -28,7 +28,7 @@ namespace ExpoExcel
                 // Grows the style array so that the style number is a valid index, keeping the
                 // entries already read. Example: style "3" resizes the array to 4 slots (0 to 3).
                 // A later, lower-numbered style shrinks the array and drops the higher entries.
-                appParams.ArrStili = (ExcelItemStyleInfo[])Utils.CopyArray(appParams.ArrStili, new ExcelItemStyleInfo[checked(Conversions.ToShort(appParams.NomeStile) + 1)]);
+                appParams.ArrStili = (ExcelItemStyleInfo[])Microsoft.VisualBasic.CompilerServices.Utils.CopyArray(appParams.ArrStili, new ExcelItemStyleInfo[checked(Conversions.ToShort(appParams.NomeStile) + 1)]);
             }
 
             if (Strings.InStr(riga, "=", CompareMethod.Binary) != 0)

@@ -204,6 +204,7 @@ namespace ExpoExcel
 		{
 			try
 			{
+				MyApp.ProgressDialog.CloseDialogRequested += ProgressDialog_CloseDialogRequested;
 				MyApp.ProgressDialog.Show(this, true, false);
 				MyApp.ProgressDialog.Line2Control.ForeColor = System.Drawing.Color.Red;
 				MyApp.ProgressDialog.ReportProgress("Inizializzazione", "Inizializzazione in corso...", "Attenzione: Non utilizzare Excel durante questa operazione");

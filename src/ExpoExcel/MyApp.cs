@@ -1,11 +1,11 @@
 using System;
 using System.IO;
 
-using Aves.Net.Tools.SDK;
-using Aves.Net.Tools.SDK.Core;
-using Aves.Net.Tools.SDK.Core.Configuration;
-using Aves.Net.Tools.SDK.Core.Logging;
-using Aves.Net.Tools.SDK.WinControls.GenericDialogs;
+using Obretor.Net.Tools.SDK;
+using Obretor.Net.Tools.SDK.Core;
+using Obretor.Net.Tools.SDK.Core.Configuration;
+using Obretor.Net.Tools.SDK.Core.Logging;
+using Obretor.Net.Tools.SDK.WinControls.GenericDialogs;
 
 using ExpoExcel.My;
 using Microsoft.VisualBasic.CompilerServices;
@@ -76,7 +76,7 @@ namespace ExpoExcel
                     _FullAppTitle = string.Format("{0} v.{1} (T{2})",
                         APPLICATION_TITLE,
                         MyProject.Application.Info.Version.ToString(),
-                        AvesUtils.App.GetAvesTerminalFormatVersion(MyProject.Application.Info.Version, false));
+                        ObretorUtils.App.GetObretorTerminalFormatVersion(MyProject.Application.Info.Version, false));
                 return _FullAppTitle;
             }
         }
@@ -85,8 +85,8 @@ namespace ExpoExcel
 
         #region Proprietà e variabili membro involcrate nei servizi
 
-        private static Aves.Net.Tools.SDK.Core.Configuration.IniFile _TerminalIniFile;
-        public static Aves.Net.Tools.SDK.Core.Configuration.IniFile TerminalIniFile
+        private static Obretor.Net.Tools.SDK.Core.Configuration.IniFile _TerminalIniFile;
+        public static Obretor.Net.Tools.SDK.Core.Configuration.IniFile TerminalIniFile
         {
             get { return _TerminalIniFile; }
         }
