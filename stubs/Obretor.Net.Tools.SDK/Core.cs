@@ -93,13 +93,14 @@ namespace Obretor.Net.Tools.SDK.Core
 	public static class ApplicationsUtils
 	{
 		/// <summary>
-		/// The arguments as typed, without the program: each argument that holds a blank is
-		/// quoted again, as the shell took its quotes away.
+		/// The arguments as typed, without the program. The shell has taken away the quotes that
+		/// kept them apart, so an argument is quoted again when it holds a blank or when there
+		/// are several.
 		/// </summary>
 		public static string GetFullCommandLine()
 		{
-			return string.Join(" ", Environment.GetCommandLineArgs().Skip(1)
-				.Select(arg => arg.Any(char.IsWhiteSpace) ? "\"" + arg + "\"" : arg));
+			string[] args = Environment.GetCommandLineArgs().Skip(1).ToArray();
+			return string.Join(" ", args.Select(arg => args.Length > 1 || arg.Any(char.IsWhiteSpace) ? "\"" + arg + "\"" : arg));
 		}
 	}
 
