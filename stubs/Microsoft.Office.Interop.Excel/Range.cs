@@ -120,13 +120,24 @@ namespace Microsoft.Office.Interop.Excel
 			}
 		}
 
-		/// <summary>Row height in points.</summary>
+		/// <summary>Row height in points; a row without one fits its tallest cell (lines of wrapped text times the font's line height).</summary>
 		public object RowHeight
 		{
 			get
 			{
 				double height;
-				return Sheet.RowHeights.TryGetValue(FirstRow, out height) ? height : Worksheet.DefaultRowHeight;
+				if (Sheet.RowHeights.TryGetValue(FirstRow, out height))
+					return height;
+				height = Worksheet.DefaultRowHeight;
+				for (int column = 1; column <= Sheet.LastColumn; column++)
+				{
+					Cell cell = Sheet.GetCell(FirstRow, column, false);
+					if (cell == null)
+						continue;
+					int lines = cell.Format.WrapText == true ? cell.Text.TrimEnd('\r', '\n').Split('\n').Length : 1;
+					height = Math.Max(height, lines * (cell.Format.FontSize ?? 11) * Worksheet.DefaultRowHeight / 11);
+				}
+				return height;
 			}
 			set
 			{

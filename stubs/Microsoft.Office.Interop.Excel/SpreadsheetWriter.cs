@@ -50,14 +50,14 @@ namespace Microsoft.Office.Interop.Excel
 			{
 				w.WriteStartDocument();
 				w.WriteProcessingInstruction("mso-application", "progid=\"Excel.Sheet\"");
-				w.WriteStartElement("Workbook", Ss);
+				w.WriteStartElement("", "Workbook", Ss);
 				w.WriteAttributeString("xmlns", "o", null, "urn:schemas-microsoft-com:office:office");
 				w.WriteAttributeString("xmlns", "x", null, X);
 				w.WriteAttributeString("xmlns", "ss", null, Ss);
-				w.WriteStartElement("Styles", Ss);
+				w.WriteStartElement("", "Styles", Ss);
 				foreach (string xml in styleXml)
 				{
-					w.WriteStartElement("Style", Ss);
+					w.WriteStartElement("", "Style", Ss);
 					w.WriteAttributeString("ss", "ID", Ss, styleIds[xml]);
 					w.WriteRaw(xml);
 					w.WriteEndElement();
@@ -73,13 +73,13 @@ namespace Microsoft.Office.Interop.Excel
 
 		private static void WriteSheet(XmlWriter w, Worksheet sheet, Dictionary<string, string> styleIds)
 		{
-			w.WriteStartElement("Worksheet", Ss);
+			w.WriteStartElement("", "Worksheet", Ss);
 			w.WriteAttributeString("ss", "Name", Ss, sheet.Name);
-			w.WriteStartElement("Table", Ss);
+			w.WriteStartElement("", "Table", Ss);
 			foreach (KeyValuePair<int, double> width in sheet.ColumnWidths)
 			{
 				// A width in characters of the standard font, about 7 pixels each plus 5 of padding, as points.
-				w.WriteStartElement("Column", Ss);
+				w.WriteStartElement("", "Column", Ss);
 				w.WriteAttributeString("ss", "Index", Ss, Num(width.Key));
 				w.WriteAttributeString("ss", "AutoFitWidth", Ss, "0");
 				w.WriteAttributeString("ss", "Width", Ss, Num((width.Value * 7 + 5) * 0.75));
@@ -110,7 +110,7 @@ namespace Microsoft.Office.Interop.Excel
 
 			foreach (KeyValuePair<int, SortedDictionary<int, Cell>> row in cellsByRow)
 			{
-				w.WriteStartElement("Row", Ss);
+				w.WriteStartElement("", "Row", Ss);
 				w.WriteAttributeString("ss", "Index", Ss, Num(row.Key));
 				double height;
 				if (sheet.RowHeights.TryGetValue(row.Key, out height))
@@ -120,7 +120,7 @@ namespace Microsoft.Office.Interop.Excel
 				}
 				foreach (Cell cell in row.Value.Values)
 				{
-					w.WriteStartElement("Cell", Ss);
+					w.WriteStartElement("", "Cell", Ss);
 					w.WriteAttributeString("ss", "Index", Ss, Num(cell.Column));
 					string xml = StyleContent(cell.Format);
 					if (xml.Length > 0)
@@ -132,7 +132,7 @@ namespace Microsoft.Office.Interop.Excel
 						w.WriteAttributeString("ss", "MergeDown", Ss, Num(merge[2] - merge[0]));
 					if (cell.Value != null)
 					{
-						w.WriteStartElement("Data", Ss);
+						w.WriteStartElement("", "Data", Ss);
 						object value = cell.Value;
 						if (value is DateTime)
 						{
