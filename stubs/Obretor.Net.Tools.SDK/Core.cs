@@ -4,6 +4,7 @@ using System;
 using System.Diagnostics;
 using System.IO;
 using System.Linq;
+using System.Runtime.InteropServices;
 using System.Text;
 
 namespace Obretor.Net.Tools.SDK.Core
@@ -29,18 +30,40 @@ namespace Obretor.Net.Tools.SDK.Core
 			ByIndex = 0,
 		}
 
-		/// <summary>True when the file exists and can't be opened for exclusive use.</summary>
+		[DllImport("libc", SetLastError = true)]
+		private static extern int readlink(string path, byte[] buffer, int size);
+
+		/// <summary>
+		/// True when the file exists and can't be opened for exclusive use, or (where /proc
+		/// tells, as Mono only keeps share modes within one process) another process holds it open.
+		/// </summary>
 		public static bool CheckIfFileIsInUse(string path)
 		{
 			if (!System.IO.File.Exists(path))
 				return false;
 			try
 			{
-				using (new FileStream(path, FileMode.Open, FileAccess.ReadWrite, FileShare.None))
-					return false;
+				using (new FileStream(path, FileMode.Open, FileAccess.ReadWrite, FileShare.None)) { }
 			}
 			catch (IOException) { return true; }
 			catch (UnauthorizedAccessException) { return true; }
+			if (!Directory.Exists("/proc/self/fd"))
+				return false;
+			string fullPath = Path.GetFullPath(path);
+			var buffer = new byte[4096];
+			foreach (string fdDirectory in Directory.GetDirectories("/proc", "*").Where(d => Path.GetFileName(d).All(char.IsDigit)))
+			{
+				string[] links;
+				try { links = Directory.GetFiles(fdDirectory + "/fd"); }
+				catch (Exception) { continue; }
+				foreach (string link in links)
+				{
+					int length = readlink(link, buffer, buffer.Length);
+					if (length > 0 && Encoding.UTF8.GetString(buffer, 0, length) == fullPath)
+						return true;
+				}
+			}
+			return false;
 		}
 
 		/// <summary>

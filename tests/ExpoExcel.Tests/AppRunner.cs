@@ -34,6 +34,17 @@ namespace ExpoExcel.Tests
 		/// <summary>Runs the program; fails after timeoutSeconds. Returns the message box texts.</summary>
 		public static List<string> Run(int timeoutSeconds, params string[] args)
 		{
+			return Run(timeoutSeconds, false, args);
+		}
+
+		/// <summary>As Run, and once a message box has been closed, closes the progress window as a user would.</summary>
+		public static List<string> RunClosingProgressWindow(int timeoutSeconds, params string[] args)
+		{
+			return Run(timeoutSeconds, true, args);
+		}
+
+		private static List<string> Run(int timeoutSeconds, bool closeProgressWindow, string[] args)
+		{
 			var messages = new List<string>();
 			string[] commandLine = new[] { ExePath }.Concat(args).ToArray();
 			mono_runtime_set_main_args(commandLine.Length, commandLine);
@@ -50,6 +61,8 @@ namespace ExpoExcel.Tests
 						messages.Add((string)text.GetValue(form));
 						form.Close();
 					}
+					else if (closeProgressWindow && messages.Count > 0 && form.Visible)
+						form.Close();
 				}
 				if (DateTime.Now > deadline && !timedOut)
 				{

@@ -29,7 +29,7 @@ namespace ExpoExcel.Tests
 
 		public static void TestMissingFileShowsInvalidPathMessage()
 		{
-			var messages = AppRunner.Run(30, Path.Combine(AppRunner.NewFolder(), "assente.txt"));
+			var messages = AppRunner.RunClosingProgressWindow(30, Path.Combine(AppRunner.NewFolder(), "assente.txt"));
 			Check(messages.Count == 1 && messages[0] == "Il percorso del file specificato non è valido o il file non esiste", "messages: " + string.Join(" | ", messages));
 		}
 
