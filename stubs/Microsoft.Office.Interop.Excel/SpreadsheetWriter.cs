@@ -37,7 +37,7 @@ namespace Microsoft.Office.Interop.Excel
 				foreach (Cell cell in sheet.Cells_.Values)
 				{
 					string xml = StyleContent(cell.Format);
-					if (xml.Length > 0 && !styleIds.ContainsKey(xml))
+					if (xml.Length > 0 && !styleIds.ContainsKey(xml) && !Hidden(sheet, cell))
 					{
 						styleIds[xml] = "s" + (styleIds.Count + 1);
 						styleXml.Add(xml);
@@ -97,7 +97,7 @@ namespace Microsoft.Office.Interop.Excel
 			};
 			foreach (Cell cell in sheet.Cells_.Values)
 			{
-				if (!sheet.Merges.Any(m => m[0] <= cell.Row && cell.Row <= m[2] && m[1] <= cell.Column && cell.Column <= m[3] && (m[0] != cell.Row || m[1] != cell.Column)))
+				if (!Hidden(sheet, cell))
 					rowOf(cell.Row)[cell.Column] = cell;
 			}
 			foreach (int[] merge in sheet.Merges)
@@ -218,6 +218,12 @@ namespace Microsoft.Office.Interop.Excel
 				w.WriteEndElement();
 			}
 			w.WriteEndElement();
+		}
+
+		/// <summary>Whether a cell lies under a merge other than at its top-left corner.</summary>
+		private static bool Hidden(Worksheet sheet, Cell cell)
+		{
+			return sheet.Merges.Any(m => m[0] <= cell.Row && cell.Row <= m[2] && m[1] <= cell.Column && cell.Column <= m[3] && (m[0] != cell.Row || m[1] != cell.Column));
 		}
 
 		/// <summary>The inner XML of a Style element for a format; empty for no format.</summary>
