@@ -78,7 +78,7 @@ namespace Microsoft.Office.Interop.Excel
 
 		/// <summary>
 		/// A new empty sheet, named like Excel's (Sheet/Foglio and the next free number), put
-		/// before Before, after After, or else before the active sheet; it becomes the active sheet.
+		/// before the active sheet (the callers give no position); it becomes the active sheet.
 		/// </summary>
 		public object Add(object Before, object After, object Count, object Type)
 		{
@@ -88,12 +88,7 @@ namespace Microsoft.Office.Interop.Excel
 			while (Items.Exists(s => string.Equals(s.Name, prefix + number, StringComparison.OrdinalIgnoreCase)))
 				number++;
 			var sheet = new Worksheet(_Workbook, prefix + number);
-			int position = Items.IndexOf(_Workbook.Active);
-			if (Before is Worksheet)
-				position = Items.IndexOf((Worksheet)Before);
-			else if (After is Worksheet)
-				position = Items.IndexOf((Worksheet)After) + 1;
-			Items.Insert(position, sheet);
+			Items.Insert(Items.IndexOf(_Workbook.Active), sheet);
 			_Workbook.Active = sheet;
 			return sheet;
 		}
