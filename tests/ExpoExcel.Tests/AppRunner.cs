@@ -61,7 +61,7 @@ namespace ExpoExcel.Tests
 						messages.Add((string)text.GetValue(form));
 						form.Close();
 					}
-					else if (closeProgressWindow && messages.Count > 0 && form.Visible)
+					else if (closeProgressWindow && messages.Count > 0 && form.Visible && !(form is ExpoExcel.MainHiddenForm))
 						form.Close();
 				}
 				if (DateTime.Now > deadline && !timedOut)
