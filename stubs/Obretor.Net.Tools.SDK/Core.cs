@@ -11,10 +11,10 @@ namespace Obretor.Net.Tools.SDK.Core
 {
 	public static class PathsUtils
 	{
-		/// <summary>Joins two path parts, whichever separator (\ or /) they use at the joint.</summary>
+		/// <summary>Joins two path parts written with \ or /, in this machine's separator.</summary>
 		public static string CombineWinPath(string path1, string path2)
 		{
-			return Path.Combine(path1.TrimEnd('\\', '/'), path2.TrimStart('\\', '/'));
+			return Path.Combine(path1.TrimEnd('\\', '/'), path2.TrimStart('\\', '/')).Replace('\\', Path.DirectorySeparatorChar);
 		}
 
 		public static string GetFileName(string path, bool removeExtension)
