@@ -1,0 +1,33 @@
+Namespace ExpoTests
+    Public Class AufgabenTests
+        ''' <summary>Job 3: a task label reveals its solution button or answer box once.</summary>
+        Public Shared Sub TestAufgabeZeigtLoesungOderEingabe()
+            Dim seite = Oeffnen(Of Expo.Expo1)()
+            Klicken(seite, "Aufgabe1")
+            Pruefen(Not Steuerung(seite, "Aufgabe1").Enabled, "Aufgabe1 bleibt anklickbar")
+            Pruefen(Steuerung(seite, "Loesung1").Visible, "Loesung1 erscheint nicht")
+            Pruefen(Not Steuerung(seite, "Eintrag2").Visible, "Eintrag2 ist vor seiner Aufgabe sichtbar")
+            Klicken(seite, "Aufgabe1a")
+            Pruefen(Not Steuerung(seite, "Aufgabe1a").Enabled, "Aufgabe1a bleibt anklickbar")
+            Pruefen(Steuerung(seite, "Eintrag2").Visible, "Eintrag2 erscheint nicht")
+        End Sub
+
+        ''' <summary>Job 3: Enter in an answer box with the right, a wrong and no answer.</summary>
+        Public Shared Sub TestAntwortMitEnter()
+            For Each fall In {New With {.Eingabe = "144", .Meldung = "Richtig", .Danach = "144", .Gesperrt = True, .Loesung = False},
+                              New With {.Eingabe = "12", .Meldung = "Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", .Danach = "144", .Gesperrt = True, .Loesung = True},
+                              New With {.Eingabe = "", .Meldung = "Bitte eíne Eingabe machen!", .Danach = "", .Gesperrt = False, .Loesung = False}}
+                Dim seite = Oeffnen(Of Expo.Expo1)()
+                Klicken(seite, "Aufgabe1a")
+                Dim box = CType(Steuerung(seite, "Eintrag2"), RichTextBox)
+                box.Text = fall.Eingabe
+                Dim meldung = EnterDruecken(box)
+                Pruefen(meldung = fall.Meldung, "Eingabe '" & fall.Eingabe & "': Meldung " & meldung)
+                Pruefen(box.Text = fall.Danach, "Eingabe '" & fall.Eingabe & "': danach steht " & box.Text)
+                Pruefen(box.ReadOnly = fall.Gesperrt, "Eingabe '" & fall.Eingabe & "': ReadOnly " & box.ReadOnly)
+                Pruefen(Steuerung(seite, "Loesung1a").Visible = fall.Loesung, "Eingabe '" & fall.Eingabe & "': Lösungsknopf")
+                seite.Close()
+            Next
+        End Sub
+    End Class
+End Namespace
