@@ -6,11 +6,13 @@ cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
 export PATH="$PWD/stubs:$PATH"
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  # Xvfb picks a free display number and writes it to fd 3 once it accepts connections.
+  display_file=$(mktemp)
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$display_file" >/dev/null 2>&1 &
   xvfb_pid=$!
-  trap 'kill $xvfb_pid 2>/dev/null' EXIT
-  export DISPLAY=:97
-  sleep 2
+  trap 'kill $xvfb_pid 2>/dev/null; rm -f "$display_file"' EXIT
+  for _ in $(seq 100); do [ -s "$display_file" ] && break; sleep 0.1; done
+  export DISPLAY=":$(head -1 "$display_file")"
 fi
 projects="src/App.vbproj"
 [ -f src/ExpoExcel/ExpoExcel.csproj ] && projects="$projects src/ExpoExcel/ExpoExcel.csproj"
