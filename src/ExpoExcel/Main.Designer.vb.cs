@@ -64,7 +64,7 @@ namespace ExpoExcel
                 }, null, null, null, true);
                 // Pasting starts at the active cell of the new sheet. The header loop below
                 // therefore assumes the data begins at cell A1.
-                SendKeys.Send("^v");
+                SendKeys.SendWait("^v");
                 // The header row is styled column by column and stops at the first cell that is
                 // blank after trimming. If A1 is empty, nothing is styled and the method still
                 // returns true.
@@ -309,14 +309,14 @@ namespace ExpoExcel
                 }
             }
 
-            // Panes are frozen only when LCK was given. SplitRow is rowIndex - 1, so for header
-            // row 3 the first 2 rows stay fixed. A value of 0 unfreezes the panes.
+            // Panes are frozen only when LCK was given. SplitRow is rowIndex, so for header
+            // row 3 the first 3 rows, header included, stay fixed. A value of 0 unfreezes the panes.
             if(headerStyle.LockRowScroll != null)
             {
                 Microsoft.Office.Interop.Excel.Window window = ExcellApp.ActiveWindow;
                 window.SplitColumn = 0;
-                // For row 1 this gives SplitRow 0, so no rows are frozen above the header.
-                window.SplitRow = checked(rowIndex - 1);
+                // For row 1 this gives SplitRow 1, so the header row itself stays fixed.
+                window.SplitRow = rowIndex;
                 window.FreezePanes = headerStyle.LockRowScroll.Value;
             }
         }
@@ -378,8 +378,8 @@ namespace ExpoExcel
                             RuntimeHelpers.GetObjectValue(NrCellula)
                         }, null, null, null), null, "Value", new object[0], null, null, null));
                         // The comparison is case-sensitive because the text-compare argument is
-                        // false. Cells holding numbers are compared through VB's conversion rules.
-                        if(Operators.ConditionalCompareObjectEqual(cellValue, txtCercato, false))
+                        // false. Cells holding numbers are compared by their text form.
+                        if(Operators.CompareString(Conversions.ToString(cellValue), txtCercato, false) == 0)
                         {
                             NewLateBinding.LateSetComplex(NewLateBinding.LateGet(ExcellApp.ActiveSheet, null, "Cells", new object[2]
                             {

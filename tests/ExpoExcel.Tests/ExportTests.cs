@@ -11,7 +11,7 @@ namespace ExpoExcel.Tests
 		public static void TestDataFileExportWritesWorkbookBesideIt()
 		{
 			string file = Path.Combine(AppRunner.NewFolder(), "dati.txt");
-			File.WriteAllText(file, "A\t9\tD\tZ\r\nCodice\tPrezzo\tData\r\n<%%ROW?F_BOLD=1%%>001\t12\t01/02/2024\r\n002\t7\t15/03/2024\r\n");
+			File.WriteAllText(file, "A\t9\tD\tZ\r\nCodice\tPrezzo\tData\r\n<%%ROW?F_BOLD=1%%>001\t12\t01/02/2024\r\n002\t7\t15/03/2024\r\n<%%HEADER?LCK=1%%>003\t5\tint=SERKEY\r\n");
 			var messages = AppRunner.Run(60, file);
 			Check(messages.Count == 0, "unexpected message: " + string.Join(" | ", messages));
 
@@ -25,6 +25,8 @@ namespace ExpoExcel.Tests
 			Check(book.Value("OBRETOR", 3, 2) == "7" && book.Style("OBRETOR", 3, 2, "Alignment", "Horizontal") == "Right"
 				&& book.Style("OBRETOR", 3, 2, "NumberFormat", "Format") == (italian ? "#.##0,00" : "#,##0.00"), "numeric column");
 			Check(book.Style("OBRETOR", 3, 3, "NumberFormat", "Format") == (italian ? "gg/mm/aaaa" : "dd/mm/yyyy"), "date column");
+			Check((string)book.Sheet("OBRETOR").Descendants(X + "SplitHorizontal").Single() == "4", "header command freezes its own row");
+			Check(book.Value("OBRETOR", 4, 3) == "SERKEY" && book.Style("OBRETOR", 4, 1, "Interior", "Color") == "#FF0000", "SERKEY row after a number");
 		}
 
 		public static void TestMissingFileShowsInvalidPathMessage()
