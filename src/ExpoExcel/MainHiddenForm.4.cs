@@ -414,6 +414,7 @@ namespace ExpoExcel
 			catch (Exception ex)
 			{
                 MyApp.Logs.AppendError(ex);
+				Close();
 			}
 		}
 		#endregion
