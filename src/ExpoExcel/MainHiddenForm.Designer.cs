@@ -409,7 +409,7 @@ namespace ExpoExcel
 							object ultimaCella = RuntimeHelpers.GetObjectValue(foglio.Cells[(short)unchecked(appParams.Row + righeUnite - 1), colonnaFine]);
 							Range intervallo = foglio.get_Range(primaCella, RuntimeHelpers.GetObjectValue(ultimaCella));
 							intervallo.MergeCells = true;
-							appParams.Row = (short)(appParams.Row + 1);
+							appParams.Row = (short)(appParams.Row + righeUnite - 1);
 						}
 						else
 						{
@@ -663,6 +663,15 @@ namespace ExpoExcel
 						valore
 					}, null, null, false, true);
 				}
+			}
+			else
+			{
+				NewLateBinding.LateSetComplex(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+				{
+					appParams.Row,
+					colonna,
+					valore
+				}, null, null, false, true);
 			}
 			object rigaCorrente = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Rows", new object[]
 			{

@@ -17,10 +17,10 @@ namespace ExpoExcel.Tests
 		public static void TestPriceListWritesStyledSheets()
 		{
 			string file = Path.Combine(AppRunner.NewFolder(), "listino.txt");
-			File.WriteAllText(file, Styles
+			File.WriteAllText(file, Styles + "6{\r\nunionecelle=01-02-03\r\n}\r\n"
 				+ "@FOGLIO_INI|4\r\nNOME=Prezzi\r\nORIENTAMENTO=ORIZZONTALE\r\nLARGHEZZA_COLONNA=01:30;02-03:12\r\n@FOGLIO_FIN\r\n"
 				+ "@DATI\r\nListino 2024|1\r\nSingola|3\t80|2\t95|2\r\n@PAGE\r\n@ci|3\r\nRiga uno\r\nRiga due\r\n@cf\r\n"
-				+ "@FOGLIO_INI\r\nNOME=\r\n@FOGLIO_FIN\r\n@DATI\r\nDoppia|3\t120|2\r\n");
+				+ "@FOGLIO_INI\r\nNOME=\r\n@FOGLIO_FIN\r\n@DATI\r\nDoppia|3\t120|2\tsenza stile\r\nTre righe|6\r\nDopo|3\r\n");
 			var messages = AppRunner.Run(60, file);
 			Check(messages.Count == 0, "unexpected message: " + string.Join(" | ", messages));
 
@@ -45,7 +45,9 @@ namespace ExpoExcel.Tests
 			Check((string)options.Element(X + "Layout").Attribute(X + "Orientation") == "Landscape" && (string)options.Element(X + "Layout").Attribute(X + "CenterHorizontal") == "1"
 				&& ((string)options.Element(X + "PageMargins").Attribute(X + "Top")).StartsWith("0.787"), "page setup");
 			Check(book.Sheet("Prezzi").Descendants(X + "RowBreak").Select(b => (string)b.Element(X + "Row")).SequenceEqual(new[] { "2" }), "page break before row 3");
-			Check(book.Value("Hotel0", 1, 2) == "120", "second sheet");
+			Check(book.Value("Hotel0", 1, 2) == "120" && book.Value("Hotel0", 1, 3) == "senza stile", "second sheet");
+			Check(book.Value("Hotel0", 2, 1) == "Tre righe" && (string)book.Cell("Hotel0", 2, 1).Attribute(Ss + "MergeDown") == "2"
+				&& book.Value("Hotel0", 5, 1) == "Dopo", "three merged rows");
 		}
 
 		public static void TestPriceListUndefinedStyleShowsListiniMessage()
