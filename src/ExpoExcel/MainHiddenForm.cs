@@ -361,7 +361,7 @@ namespace ExpoExcel
 				string filename = string.Format("{0}.tmp", appParams.nomefile);
 				string nome_Obretor = string.Format("{0}.zip", System.IO.Path.GetFileNameWithoutExtension(appParams.nomefile));
 				string sorgente = PathsUtils.CombineWinPath(PathFileput, nome_Obretor);
-				string Compress = string.Format("zipaves.exe 2 {0} {1}", filename, sorgente);
+				string Compress = string.Format("zipaves.exe 2 \"{0}\" \"{1}\"", filename, sorgente);
 				MyApp.Logs.AppendDebug("Compressione del file tramite il comando: \r\n" + Compress);
 				Interaction.Shell(Compress, AppWinStyle.Hide);
 

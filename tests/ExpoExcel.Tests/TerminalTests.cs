@@ -38,7 +38,7 @@ namespace ExpoExcel.Tests
 		public static void TestTerminalFileWithPathsGoesAsZip()
 		{
 			string folder = AppRunner.NewFolder();
-			string zipFolder = Directory.CreateDirectory(Path.Combine(folder, "zip")).FullName;
+			string zipFolder = Directory.CreateDirectory(Path.Combine(folder, "cartella zip")).FullName;
 			File.WriteAllText(TerminalIni, "[PATH]\r\nPathFile=" + zipFolder + "\r\nPathFileRemoto=R:\\remoto\\\r\n");
 			try
 			{
