@@ -1,6 +1,6 @@
 Namespace ExpoTests
     Public Class RechnerTests
-        ''' <summary>Issue 4: each click on Expo0's calculator button starts another calculator (stubs/calc.exe on PATH).</summary>
+        ''' <summary>Each click on Expo0's calculator button starts another calculator (stubs/calc.exe on PATH).</summary>
         Public Shared Sub TestRechnerknopfStartetJeKlickEinenRechner()
             Dim inhalt = Starten()
             Dim feld = inhalt.GetType().GetField("p", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)

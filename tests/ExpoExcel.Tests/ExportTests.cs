@@ -5,7 +5,7 @@ using static ExpoExcel.Tests.SpreadsheetFile;
 
 namespace ExpoExcel.Tests
 {
-	/// <summary>Issue 3: the data-file export and its error paths, from the program's start.</summary>
+	/// <summary>The data-file export and its error paths, from the program's start.</summary>
 	public static class ExportTests
 	{
 		public static void TestDataFileExportWritesWorkbookBesideIt()

@@ -5,7 +5,7 @@ using static ExpoExcel.Tests.SpreadsheetFile;
 
 namespace ExpoExcel.Tests
 {
-	/// <summary>Issue 5: the price-list export (@LISTINI=LISTINI files), from the program's start.</summary>
+	/// <summary>The price-list export (@LISTINI=LISTINI files), from the program's start.</summary>
 	public static class ListiniTests
 	{
 		private const string Styles = "@LISTINI=LISTINI\r\n@STILE_INI\r\n"

@@ -7,7 +7,7 @@ using static ExpoExcel.Tests.SpreadsheetFile;
 
 namespace ExpoExcel.Tests
 {
-	/// <summary>Issue 7: the OpenOffice Calc fallback where Excel is not installed, from the program's start.</summary>
+	/// <summary>The OpenOffice Calc fallback where Excel is not installed, from the program's start.</summary>
 	public static class OpenOfficeTests
 	{
 		// Under this variable the Excel stand-in's Application throws a COMException, as without Excel.

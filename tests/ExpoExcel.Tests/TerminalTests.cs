@@ -6,7 +6,7 @@ using static ExpoExcel.Tests.SpreadsheetFile;
 namespace ExpoExcel.Tests
 {
 	/// <summary>
-	/// Issue 6: an @AVES=LOCALE file goes to the terminal client through the clipboard, as text
+	/// An @AVES=LOCALE file goes to the terminal client through the clipboard, as text
 	/// or, with terminal.ini's paths, as a zip. The clipboard is read in this process, which still
 	/// owns it.
 	/// </summary>
