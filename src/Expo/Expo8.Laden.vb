@@ -6,7 +6,7 @@ Partial Public Class Expo8
     ''' Fills each box with a sample equation, then raises the exponent characters. Every box is
     ''' rebuilt from these fixed strings each time this runs.
     ''' </summary>
-    Private Sub Expo7_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Expo8_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Text must be assigned before any selection formatting, because assigning Text replaces
         ' the whole content and formatting applied earlier would be lost. Every box follows this
         ' order.
