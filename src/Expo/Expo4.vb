@@ -728,7 +728,7 @@ Public Class Expo4
 
     '**********************************************************************************
     'Zahlen und Schrift
-    Private Sub Expo3_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub Expo4_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         '********** Aufgabe 1 *******************************************************
 

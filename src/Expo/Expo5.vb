@@ -512,7 +512,7 @@ Public Class Expo5
     ''' Despite its name, this handles this form's Load event. It replaces the designer texts and
     ''' styles the exponents.
     ''' </summary>
-    Private Sub Expo3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Expo5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Text1.Text = "(a - x)3 + (x - a)3 = "
         ' Index 7 is the "3" after "(a - x)" and index 18 is the "3" after "(x - a)".
         Text1.SelectionStart = 7
