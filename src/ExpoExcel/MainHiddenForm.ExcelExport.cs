@@ -19,7 +19,7 @@ namespace ExpoExcel
         [MethodImpl(MethodImplOptions.NoOptimization | MethodImplOptions.NoInlining)]
         private bool ExportWorker_ExportWithExcel(ref ApplicationParametersInfo appParams, Microsoft.Office.Interop.Excel.Application ExcelApp, bool FlagControllaSERKEY, ReportExportWorkerProgress progressDelegate)
         {
-            bool ExportWorker_ExportWithExcelRet = default;
+            bool exported = default;
             long totalNumberOfLines = 0L;
             long numeroRigaImport = 0L;
             long numeroColonne = 0L;
@@ -66,7 +66,7 @@ namespace ExpoExcel
                 }
                 while (index <= 999);
 
-                long numOfColumns = 0L;
+                long numOfRows = 0L;
                 var fileName1 = appParams.nomefile + ".tmp";
                 var nFileNum2RemoveCR = RuntimeHelpers.GetObjectValue(FileSystem.FreeFile());
                 Utils.InitializeWinpc();
@@ -126,7 +126,7 @@ namespace ExpoExcel
                 }
 
                 FileSystem.FileClose(1);
-                var Temp = checked((short)0);
+                var startRow = checked((short)0);
                 FileSystem.FileOpen(Conversions.ToInteger(nFileNum2RemoveCR), appParams.nomefile, OpenMode.Input);
 
                 string[] header = null;
@@ -161,20 +161,19 @@ namespace ExpoExcel
                     // 3700 / 200 = 18%.
                     progressDelegate(@"Generazione foglio Excel (2/3)", string.Format(@"Esportazione dati in corso... ({0}%)", (checked(numeroRigaImport * 100L) / totalNumberOfLines).ToString()));
 
-                    numOfColumns = checked(numOfColumns + 1L);
-                    var switchOn = numOfColumns;
+                    numOfRows = checked(numOfRows + 1L);
 
                     // Only the first two lines are parsed. Line 1 holds the column types and line
                     // 2 holds the captions. Later lines are only counted here and are left for
                     // OpenText to load.
-                    if (switchOn <= 2 && switchOn >= 1)
+                    if (numOfRows <= 2 && numOfRows >= 1)
                     {
-                        switch (checked(switchOn - 1L))
+                        switch (checked(numOfRows - 1L))
                         {
                             case 0:
                             {
-                                Temp = checked((short)(Temp + 1));
-                                var counter = RuntimeHelpers.GetObjectValue("");
+                                startRow = checked((short)(startRow + 1));
+                                var columnCode = RuntimeHelpers.GetObjectValue("");
                                 var ArrCounter = 0;
                                 columnsDescription[1] = 1;
                                 var loopTo3 = Strings.Len(linea2RemoveCR);
@@ -183,7 +182,7 @@ namespace ExpoExcel
                                 {
                                     if (Operators.CompareString(Strings.Mid(linea2RemoveCR, i, 1), "\t", false) != 0)
                                     {
-                                        counter = Operators.AddObject(counter, Strings.Mid(linea2RemoveCR, i, 1));
+                                        columnCode = Operators.AddObject(columnCode, Strings.Mid(linea2RemoveCR, i, 1));
                                     }
                                     else
                                     {
@@ -191,7 +190,7 @@ namespace ExpoExcel
                                         // column code counts only if a tab follows it. Only the
                                         // first character of each code decides the column's type.
                                         ArrCounter = checked(ArrCounter + 1);
-                                        var formatType = Strings.Mid(Conversions.ToString(counter), 1, 1);
+                                        var formatType = Strings.Mid(Conversions.ToString(columnCode), 1, 1);
 
                                         if (Operators.CompareString(formatType, "A", false) == 0)
                                         {
@@ -210,7 +209,7 @@ namespace ExpoExcel
                                             // A digit code from 0 to 7 means a numeric column. The
                                             // digit's value becomes decimalPositions, which later
                                             // picks the number format.
-                                            decimalPositions[ArrCounter] = Conversion.Val(Strings.Mid(Conversions.ToString(counter), 1, 1));
+                                            decimalPositions[ArrCounter] = Conversion.Val(Strings.Mid(Conversions.ToString(columnCode), 1, 1));
                                         }
                                         else if (Operators.CompareString(formatType, "D", false) == 0)
                                         {
@@ -218,7 +217,7 @@ namespace ExpoExcel
                                         }
                                         else if (Operators.CompareString(formatType, "Z", false) == 0)
                                         {
-                                            // A 'Z' code ends the type line. The counter is
+                                            // A 'Z' code ends the type line. ArrCounter is
                                             // stepped back, so the 'Z' itself does not count as a
                                             // column.
                                             ArrCounter = checked(ArrCounter - 1);
@@ -230,7 +229,7 @@ namespace ExpoExcel
                                         // after each tab, which is where the next column's code
                                         // starts.
                                         columnsDescription[ArrCounter + 1] = checked(i + 1);
-                                        counter = "";
+                                        columnCode = "";
                                     }
                                 }
 
@@ -267,7 +266,7 @@ namespace ExpoExcel
 
                             case 1:
                             {
-                                Temp = checked((short)(Temp + 1));
+                                startRow = checked((short)(startRow + 1));
                                 // Captions are split on tabs with no trimming. An empty field
                                 // still takes a column slot, so captions stay aligned with sheet
                                 // columns.
@@ -300,23 +299,22 @@ namespace ExpoExcel
                 progressDelegate(@"Generazione foglio Excel (3/3)", "Elaborazione dati completata");
                 progressDelegate(null, null);
                 Thread.Sleep(50);
-                // numOfColumns counted every line read, including empty ones. Subtracting the two
+                // numOfRows counted every line read, including empty ones. Subtracting the two
                 // header lines and adding one gives the last sheet row. Example: 12 lines in the
                 // file gives 12 - 2 + 1 = 11, which is the caption row plus 10 data rows.
-                numOfColumns = checked(numOfColumns - Temp + 1L);
+                numOfRows = checked(numOfRows - startRow + 1L);
                 FileSystem.FileClose(Conversions.ToInteger(nFileNum2RemoveCR));
 
                 // A zero here returns true with only a log entry, and no workbook is opened.
-                if (numOfColumns == 0L)
+                if (numOfRows == 0L)
                 {
                     MyApp.Logs.AppendInfo("Nessun record da processare");
-                    ExportWorker_ExportWithExcelRet = true;
-                    return ExportWorker_ExportWithExcelRet;
+                    return true;
                 }
 
-                // StartRow is Temp, which is 2 after both header lines were read. The column-type
-                // line is therefore never imported, and the caption line becomes sheet row 1.
-                ExcelApp.Workbooks.OpenText(appParams.nomefile, Microsoft.Office.Interop.Excel.XlPlatform.xlWindows, Temp, Microsoft.Office.Interop.Excel.XlTextParsingType.xlDelimited, Microsoft.Office.Interop.Excel.XlTextQualifier.xlTextQualifierDoubleQuote,
+                // startRow is 2 after both header lines were read, so the column-type
+                // line is never imported, and the caption line becomes sheet row 1.
+                ExcelApp.Workbooks.OpenText(appParams.nomefile, Microsoft.Office.Interop.Excel.XlPlatform.xlWindows, startRow, Microsoft.Office.Interop.Excel.XlTextParsingType.xlDelimited, Microsoft.Office.Interop.Excel.XlTextQualifier.xlTextQualifierDoubleQuote,
                     false, true, false, false, false, false, Type.Missing, new object[]{new object[] {1, RuntimeHelpers.GetObjectValue(type[1])},
                         new object[] {2, RuntimeHelpers.GetObjectValue(type[2])},
                         new object[] {3, RuntimeHelpers.GetObjectValue(type[3])},
@@ -659,14 +657,11 @@ namespace ExpoExcel
                     // Sheet cells are 1-based and header is 0-based, hence header[i - 1].
                     for (var i = i2; i <= loopTo4; i = checked(i + 1))
                     {
-                        dynamic tempVar = xlSheet.Cells._Default[1, i].Interior;
-                        tempVar.ColorIndex = 3;
+                        xlSheet.Cells._Default[1, i].Interior.ColorIndex = 3;
 
-                        dynamic tempVar2 = xlSheet.Cells._Default[1, i].Font;
-                        tempVar2.FontStyle = "Grassetto";
+                        xlSheet.Cells._Default[1, i].Font.FontStyle = "Grassetto";
 
-                        dynamic tempVar3 = xlSheet.Cells._Default[1, i].Font;
-                        tempVar3.ColorIndex = 2;
+                        xlSheet.Cells._Default[1, i].Font.ColorIndex = 2;
 
                         // The text format is set before the value is written, so a caption that
                         // looks like a number or a date is kept as text.
@@ -689,7 +684,7 @@ namespace ExpoExcel
 
                         if (Operators.ConditionalCompareObjectEqual(campo, 1, false))
                         {
-                            xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].HorizontalAlignment = Constants.xlRight;
+                            xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].HorizontalAlignment = Constants.xlRight;
                             var decimali = decimalPositions[i];
 
                             if (Operators.ConditionalCompareObjectEqual(decimali, 0, false))
@@ -698,77 +693,77 @@ namespace ExpoExcel
                                 // for decimals. Every other id gets ',' and '.'.
                                 if (appParams.excelLanguageId == 1040)
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#.##0";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#.##0";
                                 }
                                 else
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#,##0";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#,##0";
                                 }
                             }
                             else if (Operators.ConditionalCompareObjectEqual(decimali, 1, false))
                             {
                                 if (appParams.excelLanguageId == 1040)
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#.##0,0";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#.##0,0";
                                 }
                                 else
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#,##0.0";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#,##0.0";
                                 }
                             }
                             else if (Operators.ConditionalCompareObjectEqual(decimali, 2, false))
                             {
                                 if (appParams.excelLanguageId == 1040)
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#.##0,00";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#.##0,00";
                                 }
                                 else
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#,##0.00";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#,##0.00";
                                 }
                             }
                             else if (Operators.ConditionalCompareObjectEqual(decimali, 3, false))
                             {
                                 if (appParams.excelLanguageId == 1040)
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#.##0,000";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#.##0,000";
                                 }
                                 else
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#,##0.000";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#,##0.000";
                                 }
                             }
                             else if (Operators.ConditionalCompareObjectEqual(decimali, 4, false))
                             {
                                 if (appParams.excelLanguageId == 1040)
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#.##0,0000";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#.##0,0000";
                                 }
                                 else
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#,##0.0000";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#,##0.0000";
                                 }
                             }
                             else if (Operators.ConditionalCompareObjectEqual(decimali, 5, false))
                             {
                                 if (appParams.excelLanguageId == 1040)
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#.##0,00000";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#.##0,00000";
                                 }
                                 else
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#,##0.00000";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#,##0.00000";
                                 }
                             }
                             else if (Operators.ConditionalCompareObjectEqual(decimali, 6, false))
                             {
                                 if (appParams.excelLanguageId == 1040)
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#.##0,000000";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#.##0,000000";
                                 }
                                 else
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "#,##0.000000";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "#,##0.000000";
                                 }
                             }
                             else if (Operators.ConditionalCompareObjectEqual(decimali, 7, false))
@@ -777,11 +772,11 @@ namespace ExpoExcel
                                 // grouping.
                                 if (appParams.excelLanguageId == 1040)
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "0,00";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "0,00";
                                 }
                                 else
                                 {
-                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "0.00";
+                                    xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "0.00";
                                 }
                             }
                         }
@@ -789,11 +784,11 @@ namespace ExpoExcel
                         {
                             if (appParams.excelLanguageId == 1040)
                             {
-                                xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "gg/mm/aaaa";
+                                xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "gg/mm/aaaa";
                             }
                             else
                             {
-                                xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfColumns, i]].NumberFormat = "dd/mm/yyyy";
+                                xlSheet.Range[xlSheet.Cells._Default[2, i], xlSheet.Cells._Default[numOfRows, i]].NumberFormat = "dd/mm/yyyy";
                             }
                         }
                     }
@@ -805,7 +800,7 @@ namespace ExpoExcel
                 i2 = 1;
 
                 // The loop always runs at least once, for row 1. It stops after the row equal to
-                // numOfColumns, which is the last data row.
+                // numOfRows, which is the last data row.
                 for (;; i2 = checked(i2 + 1))
                 {
                     ApplyCommandOnRow(ExcelApp, xlSheet, i2, numeroColonne);
@@ -825,15 +820,15 @@ namespace ExpoExcel
 
                     // The progress value is the current row as a whole percentage of the last row.
                     // Example: row 50 of 200 gives 25%.
-                    progressDelegate(null, string.Format("Applicazione stili in corso... ({0}%)", (checked(i2 * 100L) / numOfColumns).ToString()));
+                    progressDelegate(null, string.Format("Applicazione stili in corso... ({0}%)", (checked(i2 * 100L) / numOfRows).ToString()));
 
-                    if (i2 == numOfColumns)
+                    if (i2 == numOfRows)
                         break;
                 }
 
                 // AutoFit covers every row and the numeroColonne columns, so it runs after all
                 // formats and highlights are applied.
-                xlSheet.Range[xlSheet.Cells._Default[1, 1], xlSheet.Cells._Default[numOfColumns, numeroColonne]].Columns.AutoFit();
+                xlSheet.Range[xlSheet.Cells._Default[1, 1], xlSheet.Cells._Default[numOfRows, numeroColonne]].Columns.AutoFit();
                 progressDelegate(null, "Applicazione stili completata");
                 progressDelegate("Generazione foglio Excel", "Creazione del foglio Excel in corso...");
                 progressDelegate(null, null);
@@ -867,7 +862,7 @@ namespace ExpoExcel
                 // above.
                 workbook.SaveAs(newExcelFileName, Microsoft.Office.Interop.Excel.XlFileFormat.xlWorkbookNormal, "", "", false, false, Microsoft.Office.Interop.Excel.XlSaveAsAccessMode.xlNoChange);
 
-                ExportWorker_ExportWithExcelRet = true;
+                exported = true;
             }
             catch (Exception ex)
             {
@@ -891,7 +886,7 @@ namespace ExpoExcel
                 }
             }
 
-            return ExportWorker_ExportWithExcelRet;
+            return exported;
         }
     }
 }
