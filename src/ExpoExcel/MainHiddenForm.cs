@@ -64,18 +64,16 @@ namespace ExpoExcel
 			// 
 			this.ExportWorker.WorkerReportsProgress = true;
 			//
-			var _with1 = this;
-			_with1.AutoScaleDimensions = new System.Drawing.SizeF(6f, 13f);
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6f, 13f);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
-			var _with2 = this;
-			_with2.ClientSize = new System.Drawing.Size(121, 38);
-			_with2.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None;
-			_with2.Icon = ((System.Drawing.Icon) (resources.GetObject("$this.Icon")));
+			this.ClientSize = new System.Drawing.Size(121, 38);
+			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None;
+			this.Icon = ((System.Drawing.Icon) (resources.GetObject("$this.Icon")));
 			this.Name = "MainHiddenForm";
-			_with2.ShowInTaskbar = false;
-			_with2.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen;
+			this.ShowInTaskbar = false;
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen;
 			this.Text = "Form1";
-			_with2.WindowState = System.Windows.Forms.FormWindowState.Minimized;
+			this.WindowState = System.Windows.Forms.FormWindowState.Minimized;
 			this.ResumeLayout(false);
 			
 		}
@@ -229,13 +227,12 @@ namespace ExpoExcel
 			}
 
 			var par = new ExportWorkerStartInfo();
-			var _with1 = par;
 			// Without quotes the whole raw command line is taken as the file name, so a path with
 			// spaces still works unquoted. With quotes the arguments are parsed individually and
 			// the last non-switch argument wins.
 			if (ApplicationsUtils.GetFullCommandLine().IndexOf("\"") < 0)
 			{
-				_with1.AppParams.nomefile = ApplicationsUtils.GetFullCommandLine();
+				par.AppParams.nomefile = ApplicationsUtils.GetFullCommandLine();
 			}
 			else
 			{
@@ -270,7 +267,6 @@ namespace ExpoExcel
 					}
 				}
 			}
-			_with1 = null;
 
 			// Controlli File ricevuto in input--------
 			if (string.IsNullOrEmpty(par.AppParams.nomefile) | !File.Exists(par.AppParams.nomefile))
@@ -398,24 +394,24 @@ namespace ExpoExcel
 				appParams.excelLanguageId = ExcelApp.LanguageSettings[MsoAppLanguageID.msoLanguageIDInstall];
 
 				activeExcelWorkbook = (Excel.Workbook)ExcelApp.Workbooks.Add(Type.Missing);
-				var _with2 = (Excel.Worksheet)activeExcelWorkbook.ActiveSheet;
+				var worksheet = (Excel.Worksheet)activeExcelWorkbook.ActiveSheet;
 				appParams.ArrFogli = new SheetInfo[1];
 				appParams.Row = 0;
 				// First pass only counts lines so progress can show a percentage. The file is
 				// opened twice, so it must not change between the passes.
-				using (var _with3 = ObretorUtils.File.OpenExportFile(appParams.nomefile))
+				using (var reader = ObretorUtils.File.OpenExportFile(appParams.nomefile))
 				{
-					while (_with3.Peek() >= 0)
+					while (reader.Peek() >= 0)
 					{
 						lngTotaleRighe = lngTotaleRighe + 1;
-						_with3.ReadLine();
+						reader.ReadLine();
 					}
 				}
-				using (var _with4 = ObretorUtils.File.OpenExportFile(appParams.nomefile))
+				using (var reader = ObretorUtils.File.OpenExportFile(appParams.nomefile))
 				{
-					while ((_with4.Peek() >= 0))
+					while ((reader.Peek() >= 0))
 					{
-						string linea = _with4.ReadLine();
+						string linea = reader.ReadLine();
 						linea = Strings.Replace(linea, "|5", "");
 						strLetto = linea;
 
@@ -443,7 +439,7 @@ namespace ExpoExcel
 						else if (Strings.Trim(linea) == "@PAGE")
 						{
 							//'PAGE BREAK
-							NewLateBinding.LateCall(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "HPageBreaks", new object[] { }, null, null, null), null, "Add", new object[] { _with2.Cells[appParams.Row + 1, 1] }, new string[] { "Before" }, null, null, true);
+							NewLateBinding.LateCall(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "HPageBreaks", new object[] { }, null, null, null), null, "Add", new object[] { worksheet.Cells[appParams.Row + 1, 1] }, new string[] { "Before" }, null, null, true);
 						}
 
 
@@ -469,7 +465,7 @@ namespace ExpoExcel
 									else
 									{
 										appParams.Row = (short)(appParams.Row + 1);
-										ScriviRiga(ref appParams, _with2, linea);
+										ScriviRiga(ref appParams, worksheet, linea);
 									}
 								}
 								else if (Strings.LCase(Strings.Mid(linea, 1, 3)) == "@ci" | Strings.LCase(Strings.Mid(linea, 1, 3)) == "@cf")
@@ -492,7 +488,7 @@ namespace ExpoExcel
 										appParams.CellaMultipla = Strings.Replace(appParams.CellaMultipla, "\t", "");
 
 										//' scrive dove tutto il @CI e contenuti
-										ScriviRiga(ref appParams, _with2, appParams.CellaMultipla + appParams.CellaMultiplaStile);
+										ScriviRiga(ref appParams, worksheet, appParams.CellaMultipla + appParams.CellaMultiplaStile);
 										appParams.CellaMultipla = "";
 										appParams.CellaMultiplaStile = "";
 										appParams.CI = false;
