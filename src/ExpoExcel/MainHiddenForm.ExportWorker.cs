@@ -279,7 +279,7 @@ namespace ExpoExcel
 			try
 			{
 				bool bInt = false;
-				string t = null;
+				string terminalData = null;
 				MyApp.Logs.AppendDebug(string.Format(@"Lettura del file {0} in corso...", WorkArgs.AppParams.nomefile));
 				try
 				{
@@ -320,11 +320,11 @@ namespace ExpoExcel
 				// In base al tipo di operazione da eseguire ne viene eseguita una variante
 				ApplicationParametersInfo RefParams;
 				// The branch is chosen by a case-sensitive prefix. Only the terminal branch sets
-				// t, so only that branch can produce terminal data for the clipboard.
+				// terminalData, so only that branch can produce terminal data for the clipboard.
 				if (Strings.Left(WorkArgs.AppParams.str1, 12) == "@AVES=LOCALE")
 				{
 					RefParams = WorkArgs.AppParams;
-					t = ExportWorker_WorkInTerminal(ref RefParams);
+					terminalData = ExportWorker_WorkInTerminal(ref RefParams);
 				}
 				else if (Strings.Left(WorkArgs.AppParams.str1, 16) == "@LISTINI=LISTINI")
 				{
@@ -337,9 +337,9 @@ namespace ExpoExcel
 				}
 
 
-				// For the price-list and local branches t is still null, so the status is
-				// Succeded.
-				e.Result = ExportWorkerCompletedInfo.GetSuccesfullyCompleted(WorkArgs.AppParams, t);
+				// For the price-list and local branches terminalData is still null, so the status
+				// is Succeded.
+				e.Result = ExportWorkerCompletedInfo.GetSuccesfullyCompleted(WorkArgs.AppParams, terminalData);
 			}
 			catch (Exception ex)
 			{
@@ -433,12 +433,12 @@ namespace ExpoExcel
 		{
             // Only the clipboard fields are set. The log and dialog flags stay false, so the
             // progress handler only touches the clipboard.
-            var J = new ExportWorkerProgressInfo {
+            var progressInfo = new ExportWorkerProgressInfo {
                 DataToCopyOnClipboard = DataToCopyOnClipboard,
                 ClearClipboardBeforeSetData = ClearClipboardBeforeSetData
             };
             // The percentage is always 0; only the attached info object carries meaning.
-            ExportWorker.ReportProgress(0, J);
+            ExportWorker.ReportProgress(0, progressInfo);
 		}
 		#endregion
 		#region Dialog progress setters
@@ -455,13 +455,13 @@ namespace ExpoExcel
                 return;
             }
                 
-            var J = new ExportWorkerProgressInfo {
+            var progressInfo = new ExportWorkerProgressInfo {
                 AppendOnProgressDialog = true,
                 AppendOnLog = false,
                 CurrentProgressAction = CurrentAction,
                 ProgressLine1 = line1
             };
-            ExportWorker.ReportProgress(0, J);
+            ExportWorker.ReportProgress(0, progressInfo);
 		}
 		#endregion
 
@@ -471,13 +471,13 @@ namespace ExpoExcel
 		/// </summary>
         private void ExportWorker_ReportLogProgress(string Message, ExportWorkerProgressInfo.LogTypes logType)
 		{
-            var J = new ExportWorkerProgressInfo {
+            var progressInfo = new ExportWorkerProgressInfo {
                 AppendOnProgressDialog = false,
                 AppendOnLog = true,
                 LogType = logType,
                 LogMessage = Message
             };
-            ExportWorker.ReportProgress(0, J);
+            ExportWorker.ReportProgress(0, progressInfo);
 		}
 		#endregion
 
