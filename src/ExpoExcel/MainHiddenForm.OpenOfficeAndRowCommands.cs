@@ -192,27 +192,16 @@ namespace ExpoExcel
                         foreach (KeyValuePair<string, string> item in rowCommandInfo.Parameters)
                         {
                             string paramName = item.Key.ToUpper();
-                            bool tmpBool;
 
                             // Flags count as on only for the exact value "1". Any other value sets
                             // them to false. A parameter that is absent leaves the property unset.
                             if (paramName == "IEC")
                             {
-                                if (item.Value != "1")
-                                    tmpBool = false;
-                                else
-                                    tmpBool = true;
-
-                                headerStyleCommandInfo.IncludeEmptyCells = tmpBool;
+                                headerStyleCommandInfo.IncludeEmptyCells = item.Value == "1";
                             }
                             else if (paramName == "LCK")
                             {
-                                if (item.Value != "1")
-                                    tmpBool = false;
-                                else
-                                    tmpBool = true;
-
-                                headerStyleCommandInfo.LockRowScroll = tmpBool;
+                                headerStyleCommandInfo.LockRowScroll = item.Value == "1";
                             }
                         }
 
@@ -229,13 +218,7 @@ namespace ExpoExcel
 
                             if (paramName == "F_BOLD")
                             {
-                                bool tmpBool3;
-                                if (item2.Value != "1")
-                                    tmpBool3 = false;
-                                else
-                                    tmpBool3 = true;
-
-                                rowStyleCommandInfo.Font_Bold = tmpBool3;
+                                rowStyleCommandInfo.Font_Bold = item2.Value == "1";
                             }
                         }
 
