@@ -11,9 +11,9 @@ namespace ExpoExcel
 		/// Plain cache fields with no checks. NomeStile starts null and nrFoglio starts at zero
 		/// until callers set them.
 		/// </summary>
-		public string str1;
+		public string contenutoFile;
 		public string nomefile;
-		public string foglio_Renamed;
+		public string foglio;
 		public Int16 Row;
 		public ExcelItemStyleInfo[] ArrStili;
 		public SheetInfo[] ArrFogli;

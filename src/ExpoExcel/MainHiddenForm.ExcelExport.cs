@@ -34,7 +34,7 @@ namespace ExpoExcel
                 progressDelegate("Generazione foglio Excel (1/3)", "Preparazione all'elaborazione dei dati in corso...");
                 progressDelegate(null, null);
                 Thread.Sleep(50);
-                appParams.str1 = "";
+                appParams.contenutoFile = "";
 
                 appParams.excelLanguageId = ExcelApp.LanguageSettings.LanguageID[Microsoft.Office.Core.MsoAppLanguageID.msoLanguageIDInstall];
                 var excelVersionObj = new Version(ExcelApp.Version);

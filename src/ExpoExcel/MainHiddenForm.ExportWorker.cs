@@ -291,12 +291,12 @@ namespace ExpoExcel
 					ExportWorker_ReportLogProgress(string.Format(@"Caricamento del file: '{0}'", WorkArgs.AppParams.nomefile), ExportWorkerProgressInfo.LogTypes.DebugLog);
 					FileSystem.FileOpen(1, WorkArgs.AppParams.nomefile, OpenMode.Binary, OpenAccess.Read, OpenShare.Default, -1);
 					// The buffer is as long as the whole file, so one FileGet reads all of it. The
-					// text is appended to whatever str1 already holds.
+					// text is appended to whatever contenutoFile already holds.
 					string lData = Strings.Space(Convert.ToInt32(FileSystem.LOF(1)));
 					while (!FileSystem.EOF(1))
 					{
 						FileSystem.FileGet(1, ref lData, -1L, false);
-						WorkArgs.AppParams.str1 = WorkArgs.AppParams.str1 + lData;
+						WorkArgs.AppParams.contenutoFile = WorkArgs.AppParams.contenutoFile + lData;
 					}
 					FileSystem.FileClose(new int[] { 1 });
 				}
@@ -310,7 +310,7 @@ namespace ExpoExcel
 				}
 				// A case-sensitive match anywhere in the content. The flag is used only by the
 				// local export.
-				if (Strings.InStr(1, WorkArgs.AppParams.str1, "int=SERKEY", CompareMethod.Binary) != 0)
+				if (Strings.InStr(1, WorkArgs.AppParams.contenutoFile, "int=SERKEY", CompareMethod.Binary) != 0)
 					bInt = true;
 
 				MyApp.Logs.AppendDebug("Avvio della procedura di esportazione");
@@ -321,12 +321,12 @@ namespace ExpoExcel
 				ApplicationParametersInfo RefParams;
 				// The branch is chosen by a case-sensitive prefix. Only the terminal branch sets
 				// terminalData, so only that branch can produce terminal data for the clipboard.
-				if (Strings.Left(WorkArgs.AppParams.str1, 12) == "@AVES=LOCALE")
+				if (Strings.Left(WorkArgs.AppParams.contenutoFile, 12) == "@AVES=LOCALE")
 				{
 					RefParams = WorkArgs.AppParams;
 					terminalData = ExportWorker_WorkInTerminal(ref RefParams);
 				}
-				else if (Strings.Left(WorkArgs.AppParams.str1, 16) == "@LISTINI=LISTINI")
+				else if (Strings.Left(WorkArgs.AppParams.contenutoFile, 16) == "@LISTINI=LISTINI")
 				{
 					RefParams = WorkArgs.AppParams;
 					ExportWorker_WorkWithListini(ref RefParams, new ReportExportWorkerProgress(ExportWorker_ReportProgress));

@@ -19,7 +19,7 @@ namespace ExpoExcel
 					string allineamentoOriz = Strings.LCase(appParams.ArrStili[Conversions.ToShort(stile)].AllineamentoOriz);
 					if (Operators.CompareString(allineamentoOriz, "centro", false) == 0)
 					{
-						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -30,7 +30,7 @@ namespace ExpoExcel
 					}
 					else if (Operators.CompareString(allineamentoOriz, "destra", false) == 0)
 					{
-						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -41,7 +41,7 @@ namespace ExpoExcel
 					}
 					else if (Operators.CompareString(allineamentoOriz, "sinistra", false) == 0)
 					{
-						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -56,7 +56,7 @@ namespace ExpoExcel
 					string allineamentoVert = appParams.ArrStili[Conversions.ToShort(stile)].AllineamentoVert;
 					if (Operators.CompareString(allineamentoVert, "basso", false) == 0)
 					{
-						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -67,7 +67,7 @@ namespace ExpoExcel
 					}
 					else if (Operators.CompareString(allineamentoVert, "centro", false) == 0)
 					{
-						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -78,7 +78,7 @@ namespace ExpoExcel
 					}
 					else if (Operators.CompareString(allineamentoVert, "alto", false) == 0)
 					{
-						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -90,7 +90,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].BackgroundColor, "", false) != 0)
 				{
-					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna
@@ -107,7 +107,7 @@ namespace ExpoExcel
 					{
 						if (Conversions.ToDouble(appParams.ArrStili[Conversions.ToShort(stile)].Border) == 2.0)
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -120,7 +120,7 @@ namespace ExpoExcel
 						}
 						else
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -148,7 +148,7 @@ namespace ExpoExcel
 						{
 							if (colonnaInizio != 0 && colonnaFine != 0)
 							{
-								Worksheet foglio = (Worksheet)activeExcelWorkbook.Sheets[appParams.foglio_Renamed];
+								Worksheet foglio = (Worksheet)activeExcelWorkbook.Sheets[appParams.foglio];
 								object primaCella = RuntimeHelpers.GetObjectValue(foglio.Cells[appParams.Row, colonnaInizio]);
 								object ultimaCella = RuntimeHelpers.GetObjectValue(foglio.Cells[appParams.Row, colonnaFine]);
 								Range intervallo = foglio.get_Range(primaCella, RuntimeHelpers.GetObjectValue(ultimaCella));
@@ -157,7 +157,7 @@ namespace ExpoExcel
 						}
 						else if (colonnaInizio != 0 && colonnaFine != 0)
 						{
-							Worksheet foglio = (Worksheet)activeExcelWorkbook.Sheets[appParams.foglio_Renamed];
+							Worksheet foglio = (Worksheet)activeExcelWorkbook.Sheets[appParams.foglio];
 							object primaCella = RuntimeHelpers.GetObjectValue(foglio.Cells[appParams.Row, colonnaInizio]);
 							object ultimaCella = RuntimeHelpers.GetObjectValue(foglio.Cells[appParams.Row, colonnaFine]);
 							Range intervallo = foglio.get_Range(primaCella, RuntimeHelpers.GetObjectValue(ultimaCella));
@@ -169,7 +169,7 @@ namespace ExpoExcel
 				{
 					if (Conversions.ToDouble(appParams.ArrStili[Conversions.ToShort(stile)].BorderDown) == 2.0)
 					{
-						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -185,7 +185,7 @@ namespace ExpoExcel
 					}
 					else
 					{
-						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -204,7 +204,7 @@ namespace ExpoExcel
 				{
 					if (Conversions.ToDouble(appParams.ArrStili[Conversions.ToShort(stile)].BorderTop) == 2.0)
 					{
-						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -220,7 +220,7 @@ namespace ExpoExcel
 					}
 					else
 					{
-						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -239,7 +239,7 @@ namespace ExpoExcel
 				{
 					if (Conversions.ToDouble(appParams.ArrStili[Conversions.ToShort(stile)].BorderRight) == 2.0)
 					{
-						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -255,7 +255,7 @@ namespace ExpoExcel
 					}
 					else
 					{
-						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -274,7 +274,7 @@ namespace ExpoExcel
 				{
 					if (Conversions.ToDouble(appParams.ArrStili[Conversions.ToShort(stile)].BorderLeft) == 2.0)
 					{
-						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -290,7 +290,7 @@ namespace ExpoExcel
 					}
 					else
 					{
-						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+						object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 						{
 							appParams.Row,
 							colonna
@@ -307,7 +307,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].Color, "", false) != 0)
 				{
-					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna
@@ -320,7 +320,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].Font_Renamed, "", false) != 0)
 				{
-					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna
@@ -333,7 +333,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].FontSize, "", false) != 0 && Versioned.IsNumeric(appParams.ArrStili[Conversions.ToShort(stile)].FontSize))
 				{
-					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna
@@ -346,7 +346,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].Grassetto, "", false) != 0)
 				{
-					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna
@@ -359,7 +359,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].Corsivo, "", false) != 0)
 				{
-					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna
@@ -372,7 +372,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].Sottolineato, "", false) != 0)
 				{
-					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna
@@ -402,7 +402,7 @@ namespace ExpoExcel
 					}
 					if (colonnaInizio != 0 && colonnaFine != 0)
 					{
-						Worksheet foglio = (Worksheet)activeExcelWorkbook.Sheets[appParams.foglio_Renamed];
+						Worksheet foglio = (Worksheet)activeExcelWorkbook.Sheets[appParams.foglio];
 						if (righeUnite != 0)
 						{
 							object primaCella = RuntimeHelpers.GetObjectValue(foglio.Cells[appParams.Row, colonnaInizio]);
@@ -422,7 +422,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].RowSize, "", false) != 0)
 				{
-					object righe = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Rows", new object[]
+					object righe = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Rows", new object[]
 					{
 						appParams.Row
 					}, null, null, null));
@@ -438,7 +438,7 @@ namespace ExpoExcel
 					{
 						if (Conversions.ToInteger(appParams.excelLanguageId) == 1040)
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -450,7 +450,7 @@ namespace ExpoExcel
 						}
 						else
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -465,7 +465,7 @@ namespace ExpoExcel
 					{
 						if (Conversions.ToInteger(appParams.excelLanguageId) == 1040)
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -477,7 +477,7 @@ namespace ExpoExcel
 						}
 						else
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -492,7 +492,7 @@ namespace ExpoExcel
 					{
 						if (Conversions.ToInteger(appParams.excelLanguageId) == 1040)
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -504,7 +504,7 @@ namespace ExpoExcel
 						}
 						else
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -519,7 +519,7 @@ namespace ExpoExcel
 					{
 						if (Conversions.ToInteger(appParams.excelLanguageId) == 1040)
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -531,7 +531,7 @@ namespace ExpoExcel
 						}
 						else
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -546,7 +546,7 @@ namespace ExpoExcel
 					{
 						if (Conversions.ToInteger(appParams.excelLanguageId) == 1040)
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -558,7 +558,7 @@ namespace ExpoExcel
 						}
 						else
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -573,7 +573,7 @@ namespace ExpoExcel
 					{
 						if (Conversions.ToInteger(appParams.excelLanguageId) == 1040)
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -585,7 +585,7 @@ namespace ExpoExcel
 						}
 						else
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -600,7 +600,7 @@ namespace ExpoExcel
 					{
 						if (Conversions.ToInteger(appParams.excelLanguageId) == 1040)
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -612,7 +612,7 @@ namespace ExpoExcel
 						}
 						else
 						{
-							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+							object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 							{
 								appParams.Row,
 								colonna
@@ -626,7 +626,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].TestoCapo, "", false) != 0)
 				{
-					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					object cella = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna
@@ -638,7 +638,7 @@ namespace ExpoExcel
 				}
 				if (Operators.CompareString(appParams.ArrStili[Conversions.ToShort(stile)].Decimali, "", false) != 0)
 				{
-					NewLateBinding.LateSetComplex(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					NewLateBinding.LateSetComplex(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna,
@@ -647,7 +647,7 @@ namespace ExpoExcel
 				}
 				else if (righeUnite != 0)
 				{
-					NewLateBinding.LateSetComplex(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					NewLateBinding.LateSetComplex(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row - righeUnite + 1,
 						colonna,
@@ -656,7 +656,7 @@ namespace ExpoExcel
 				}
 				else
 				{
-					NewLateBinding.LateSetComplex(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+					NewLateBinding.LateSetComplex(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 					{
 						appParams.Row,
 						colonna,
@@ -666,19 +666,19 @@ namespace ExpoExcel
 			}
 			else
 			{
-				NewLateBinding.LateSetComplex(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Cells", new object[]
+				NewLateBinding.LateSetComplex(activeExcelWorkbook.Sheets[appParams.foglio], null, "Cells", new object[]
 				{
 					appParams.Row,
 					colonna,
 					valore
 				}, null, null, false, true);
 			}
-			object rigaCorrente = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Rows", new object[]
+			object rigaCorrente = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Rows", new object[]
 			{
 				appParams.Row
 			}, null, null, null));
 			double altezzaRiga = Conversions.ToDouble(NewLateBinding.LateGet(rigaCorrente, null, "RowHeight", new object[0], null, null, null));
-			object rigaDaAggiornare = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "Rows", new object[]
+			object rigaDaAggiornare = RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "Rows", new object[]
 			{
 				appParams.Row
 			}, null, null, null));

@@ -169,13 +169,13 @@ namespace ExpoExcel
                             appParams.ArrFogli[0].Nome = "Hotel" + Conversions.ToString(appParams.nrFoglio);
                             // The sheet is found again by this name when the margins are set
                             // below, so it must match the name given to the worksheet.
-                            appParams.foglio_Renamed = appParams.ArrFogli[0].Nome;
+                            appParams.foglio = appParams.ArrFogli[0].Nome;
                             appParams.nrFoglio = checked((short)(appParams.nrFoglio + 1));
                         }
                         else
                         {
                             appParams.ArrFogli[0].Nome = valore;
-                            appParams.foglio_Renamed = appParams.ArrFogli[0].Nome;
+                            appParams.foglio = appParams.ArrFogli[0].Nome;
                         }
                         break;
                     case "ORIENTAMENTO":
@@ -216,39 +216,39 @@ namespace ExpoExcel
                 // settings.
                 if (Operators.CompareString(appParams.ArrFogli[0].FooterMargin, "", false) != 0)
                 {
-                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "PageSetup", new object[0], null, null, null), null, "FooterMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].FooterMargin)) }, null, null, false, true);
+                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "PageSetup", new object[0], null, null, null), null, "FooterMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].FooterMargin)) }, null, null, false, true);
                 }
 
                 if (Operators.CompareString(appParams.ArrFogli[0].HeaderMargin, "", false) != 0)
                 {
-                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "PageSetup", new object[0], null, null, null), null, "HeaderMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].HeaderMargin)) }, null, null, false, true);
+                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "PageSetup", new object[0], null, null, null), null, "HeaderMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].HeaderMargin)) }, null, null, false, true);
                 }
 
                 if (Operators.CompareString(appParams.ArrFogli[0].MarginTop, "", false) != 0)
                 {
-                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "PageSetup", new object[0], null, null, null), null, "TopMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].MarginTop)) }, null, null, false, true);
+                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "PageSetup", new object[0], null, null, null), null, "TopMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].MarginTop)) }, null, null, false, true);
                 }
 
                 if (Operators.CompareString(appParams.ArrFogli[0].MarginLeft, "", false) != 0)
                 {
-                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "PageSetup", new object[0], null, null, null), null, "LeftMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].MarginLeft)) }, null, null, false, true);
+                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "PageSetup", new object[0], null, null, null), null, "LeftMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].MarginLeft)) }, null, null, false, true);
                 }
 
                 if (Operators.CompareString(appParams.ArrFogli[0].MarginDown, "", false) != 0)
                 {
-                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "PageSetup", new object[0], null, null, null), null, "BottomMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].MarginDown)) }, null, null, false, true);
+                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "PageSetup", new object[0], null, null, null), null, "BottomMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].MarginDown)) }, null, null, false, true);
                 }
 
                 if (Operators.CompareString(appParams.ArrFogli[0].MarginRight, "", false) != 0)
                 {
-                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "PageSetup", new object[0], null, null, null), null, "RightMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].MarginRight)) }, null, null, false, true);
+                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "PageSetup", new object[0], null, null, null), null, "RightMargin", new object[] { ExcelApp.CentimetersToPoints(Conversions.ToDouble(appParams.ArrFogli[0].MarginRight)) }, null, null, false, true);
                 }
 
                 if (Operators.CompareString(appParams.ArrFogli[0].OrizAlign, "", false) != 0)
                 {
                     // The value must convert to a Boolean, such as "True" or "False", or a number
                     // where zero means false.
-                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "PageSetup", new object[0], null, null, null), null, "CenterHorizontally", new object[] { Conversions.ToBoolean(appParams.ArrFogli[0].OrizAlign) }, null, null, false, true);
+                    NewLateBinding.LateSetComplex(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "PageSetup", new object[0], null, null, null), null, "CenterHorizontally", new object[] { Conversions.ToBoolean(appParams.ArrFogli[0].OrizAlign) }, null, null, false, true);
                 }
 
                 if (Operators.CompareString(appParams.ArrFogli[0].LarghezzaColonne, "", false) != 0)

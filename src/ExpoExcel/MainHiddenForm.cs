@@ -321,8 +321,8 @@ namespace ExpoExcel
 			FileSystem.FileOpen(1, appParams.nomefile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default);
 			// Pre-sizes the string to the file length, because FileGet on a string reads exactly
 			// as many characters as the string already holds.
-			appParams.str1 = Strings.Space((int)FileSystem.LOF(1));
-			FileSystem.FileGet(1, ref appParams.str1);
+			appParams.contenutoFile = Strings.Space((int)FileSystem.LOF(1));
+			FileSystem.FileGet(1, ref appParams.contenutoFile);
 			FileSystem.FileClose(1);
 
 			//Rallento finché non ho chiuso
@@ -331,9 +331,9 @@ namespace ExpoExcel
 			// Drops the first 12 characters, then after trimming leading blanks drops 2 more, so
 			// the export header is replaced by the @OBRETOR and @VERSIONE lines built above; the
 			// source file is assumed to start with that fixed-width header.
-			appParams.str1 = Strings.Mid(appParams.str1, 13);
-			appParams.str1 = Strings.Mid(Strings.LTrim(appParams.str1), 3);
-			appParams.str1 = strConvert + Strings.LTrim(appParams.str1);
+			appParams.contenutoFile = Strings.Mid(appParams.contenutoFile, 13);
+			appParams.contenutoFile = Strings.Mid(Strings.LTrim(appParams.contenutoFile), 3);
+			appParams.contenutoFile = strConvert + Strings.LTrim(appParams.contenutoFile);
 
 			string PathFileput = MyApp.TerminalIniFile.GetValue("PATH", "PathFile", string.Empty);
 			string PathFileRemoteCopy = MyApp.TerminalIniFile.GetValue("PATH", "PathFileRemoto", string.Empty);
@@ -348,7 +348,7 @@ namespace ExpoExcel
 			if (!((PathFileput == "") | (PathFileRemoteCopy == "")))
 			{
 				FileSystem.FileOpen(1, appParams.nomefile + ".tmp", OpenMode.Output, OpenAccess.Default, OpenShare.Default);
-				FileSystem.PrintLine(1, appParams.str1);
+				FileSystem.PrintLine(1, appParams.contenutoFile);
 				FileSystem.FileClose(1);
 
 				// Polls for up to 60 seconds, one check per second, for the zip to appear. The
@@ -374,7 +374,7 @@ namespace ExpoExcel
 				// separator.
 				return "@FILE=" + PathFileRemoteCopy + nome_Obretor;
 			}
-			return appParams.str1;
+			return appParams.contenutoFile;
 		}
 
 		private bool ExportWorker_WorkWithListini(ref ApplicationParametersInfo appParams, ReportExportWorkerProgress progressDelegate)
@@ -439,7 +439,7 @@ namespace ExpoExcel
 						else if (Strings.Trim(linea) == "@PAGE")
 						{
 							//'PAGE BREAK
-							NewLateBinding.LateCall(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio_Renamed], null, "HPageBreaks", new object[] { }, null, null, null), null, "Add", new object[] { worksheet.Cells[appParams.Row + 1, 1] }, new string[] { "Before" }, null, null, true);
+							NewLateBinding.LateCall(NewLateBinding.LateGet(activeExcelWorkbook.Sheets[appParams.foglio], null, "HPageBreaks", new object[] { }, null, null, null), null, "Add", new object[] { worksheet.Cells[appParams.Row + 1, 1] }, new string[] { "Before" }, null, null, true);
 						}
 
 
