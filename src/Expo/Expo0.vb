@@ -18,6 +18,7 @@ Public Class Expo0
     End Function
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rechner.Click
         ' Each click starts another calculator, and p holds only the latest one.
+        If p IsNot Nothing Then p.Dispose()
         p = Process.Start("calc.exe")
         ' Wait until the calculator accepts input, because before that its main window handle can
         ' still be zero.

@@ -4,11 +4,12 @@ Namespace ExpoTests
         Public Shared Sub TestRechnerknopfStartetJeKlickEinenRechner()
             Dim inhalt = Starten()
             Dim feld = inhalt.GetType().GetField("p", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            ' The page disposes the last Process object on the next click, so only the ids are kept.
             Dim gestartet As New List(Of Process)
             Try
                 For klick = 1 To 2
                     Klicken(inhalt, "Rechner")
-                    gestartet.Add(CType(feld.GetValue(inhalt), Process))
+                    gestartet.Add(Process.GetProcessById(CType(feld.GetValue(inhalt), Process).Id))
                 Next
                 Pruefen(gestartet(0).Id <> gestartet(1).Id, "der zweite Klick startet keinen weiteren Rechner")
                 For Each rechner In gestartet
