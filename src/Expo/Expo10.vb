@@ -237,7 +237,7 @@ Public Class Expo10
 
     Private Sub Eintrag8_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag8.KeyPress
         If e.KeyChar = Chr(13) Then
-            If Eintrag8.Text = "30" Then
+            If Eintrag8.Text = "31" Then
                 MsgBox("Richtig")
                 Eintrag8.ReadOnly = True
                 Loesung2a.Visible = True
@@ -248,7 +248,7 @@ Public Class Expo10
 
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                Eintrag8.Text = "30"
+                Eintrag8.Text = "31"
                 Eintrag8.ReadOnly = True
                 Loesung2a.Visible = True
                 Loesung2a.Focus()

@@ -29,5 +29,20 @@ Namespace ExpoTests
                 seite.Close()
             Next
         End Sub
+
+        ''' <summary>Job 3: each of these answers gets its message and locks the box.</summary>
+        Public Shared Sub TestAntwortSperrtDasFeld()
+            For Each fall In {New With {.Seite = GetType(Expo.Expo10), .Aufgabe = "Aufgabe2a", .Feld = "Eintrag8", .Eingabe = "31", .Meldung = "Richtig"}}
+                Dim seite = CType(Activator.CreateInstance(fall.Seite), Form)
+                seite.Show()
+                Application.DoEvents()
+                Klicken(seite, fall.Aufgabe)
+                Dim box = CType(Steuerung(seite, fall.Feld), TextBoxBase)
+                box.Text = fall.Eingabe
+                Dim meldung = EnterDruecken(box)
+                Pruefen(meldung = fall.Meldung AndAlso box.ReadOnly, fall.Seite.Name & "." & fall.Feld & " '" & fall.Eingabe & "': " & meldung & ", ReadOnly " & box.ReadOnly)
+                seite.Close()
+            Next
+        End Sub
     End Class
 End Namespace
