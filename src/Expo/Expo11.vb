@@ -168,7 +168,7 @@ Public Class Expo11
          ' The expected string is exactly Eintrag2.MaxLength (2) characters long. A longer answer
          ' could never be typed, so changing the answer here means changing MaxLength in the
          ' designer too. The same rule holds for every answer box on this page.
-         If Eintrag2.Text = "84" Then
+         If Eintrag2.Text = "83" Then
             MsgBox("Richtig", MsgBoxStyle.OkOnly, Nothing)
             ' ReadOnly only stops editing, and KeyPress still fires. Pressing Enter in the box
             ' again repeats the check against the locked-in text.
@@ -179,7 +179,7 @@ Public Class Expo11
             MsgBox("Bitte eíne Eingabe machen!", MsgBoxStyle.OkOnly, Nothing)
          Else
             MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", MsgBoxStyle.OkOnly, Nothing)
-            Eintrag2.Text = "84"
+            Eintrag2.Text = "83"
             Eintrag2.ReadOnly = True
             Loesung1a.Visible = True
             Loesung1a.Focus()
@@ -230,7 +230,7 @@ Public Class Expo11
    End Sub
    Private Sub Eintrag12_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag12.KeyPress
       If e.KeyChar = Chr(13) Then
-         If Eintrag12.Text = "16978" Then
+         If Eintrag12.Text = "16971" Then
             MsgBox("Richtig", MsgBoxStyle.OkOnly, Nothing)
             Eintrag12.ReadOnly = True
             Loesung4a.Visible = True
@@ -239,7 +239,7 @@ Public Class Expo11
             MsgBox("Bitte eíne Eingabe machen!", MsgBoxStyle.OkOnly, Nothing)
          Else
             MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", MsgBoxStyle.OkOnly, Nothing)
-            Eintrag12.Text = "16978"
+            Eintrag12.Text = "16971"
             Eintrag12.ReadOnly = True
             Loesung4a.Visible = True
             Loesung4a.Focus()
@@ -269,7 +269,7 @@ Public Class Expo11
    End Sub
    Private Sub Eintrag20_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag20.KeyPress
       If e.KeyChar = Chr(13) Then
-         If Eintrag20.Text = "2978,8" Then
+         If Eintrag20.Text = "2866,2" Then
             MsgBox("Richtig", MsgBoxStyle.OkOnly, Nothing)
             Eintrag20.ReadOnly = True
             Loesung6a.Visible = True
@@ -278,7 +278,7 @@ Public Class Expo11
             MsgBox("Bitte eíne Eingabe machen!", MsgBoxStyle.OkOnly, Nothing)
          Else
             MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", MsgBoxStyle.OkOnly, Nothing)
-            Eintrag20.Text = "2978,8"
+            Eintrag20.Text = "2866,2"
             Eintrag20.ReadOnly = True
             Loesung6a.Visible = True
             Loesung6a.Focus()

@@ -32,7 +32,10 @@ Namespace ExpoTests
 
         ''' <summary>Job 3: each of these answers gets its message and locks the box.</summary>
         Public Shared Sub TestAntwortSperrtDasFeld()
-            For Each fall In {New With {.Seite = GetType(Expo.Expo10), .Aufgabe = "Aufgabe2a", .Feld = "Eintrag8", .Eingabe = "31", .Meldung = "Richtig"}}
+            For Each fall In {New With {.Seite = GetType(Expo.Expo10), .Aufgabe = "Aufgabe2a", .Feld = "Eintrag8", .Eingabe = "31", .Meldung = "Richtig"},
+                              New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe1a", .Feld = "Eintrag2", .Eingabe = "83", .Meldung = "Richtig"},
+                              New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe4a", .Feld = "Eintrag12", .Eingabe = "16971", .Meldung = "Richtig"},
+                              New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe6a", .Feld = "Eintrag20", .Eingabe = "2866,2", .Meldung = "Richtig"}}
                 Dim seite = CType(Activator.CreateInstance(fall.Seite), Form)
                 seite.Show()
                 Application.DoEvents()
