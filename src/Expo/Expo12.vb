@@ -139,10 +139,10 @@ Public Class Expo12
         ' Only Enter triggers the check. The text is compared as an exact string with no trimming,
         ' so "1.5" or "1,5 " counts as wrong.
         If e.KeyChar = Chr(13) Then
-            ' Each answer string is exactly as long as its box's MaxLength (here 4 for "1771").
+            ' Each answer string is exactly as long as its box's MaxLength (here 4 for "1842").
             ' Changing an answer means changing that MaxLength too, or the right value cannot be
             ' typed.
-            If Eintrag3.Text = "1771" Then
+            If Eintrag3.Text = "1842" Then
                 MsgBox("Richtig")
                 ' A correct entry only locks the box. For this task the solution button appears
                 ' only after a wrong entry.
@@ -153,7 +153,7 @@ Public Class Expo12
                 ' A wrong entry is replaced by the answer and locked, so each box is judged only
                 ' once.
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                Eintrag3.Text = "1771"
+                Eintrag3.Text = "1842"
                 Eintrag3.ReadOnly = True
                 Loesung1a.Visible = True
                 Loesung1a.Focus()

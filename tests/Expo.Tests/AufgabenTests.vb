@@ -35,7 +35,8 @@ Namespace ExpoTests
             For Each fall In {New With {.Seite = GetType(Expo.Expo10), .Aufgabe = "Aufgabe2a", .Feld = "Eintrag8", .Eingabe = "31", .Meldung = "Richtig"},
                               New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe1a", .Feld = "Eintrag2", .Eingabe = "83", .Meldung = "Richtig"},
                               New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe4a", .Feld = "Eintrag12", .Eingabe = "16971", .Meldung = "Richtig"},
-                              New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe6a", .Feld = "Eintrag20", .Eingabe = "2866,2", .Meldung = "Richtig"}}
+                              New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe6a", .Feld = "Eintrag20", .Eingabe = "2866,2", .Meldung = "Richtig"},
+                              New With {.Seite = GetType(Expo.Expo12), .Aufgabe = "Aufgabe1a", .Feld = "Eintrag3", .Eingabe = "1842", .Meldung = "Richtig"}}
                 Dim seite = CType(Activator.CreateInstance(fall.Seite), Form)
                 seite.Show()
                 Application.DoEvents()
