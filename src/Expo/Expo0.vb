@@ -20,12 +20,16 @@ Public Class Expo0
         ' Each click starts another calculator, and p holds only the latest one.
         If p IsNot Nothing Then p.Dispose()
         p = Process.Start("calc.exe")
-        ' Wait until the calculator accepts input, because before that its main window handle can
-        ' still be zero.
-        p.WaitForInputIdle()
-        ' HWND_TOPMOST (-1) keeps the calculator above all other windows. The flags value 3 is
-        ' SWP_NOSIZE Or SWP_NOMOVE, so the zero position and size arguments are ignored.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, 3)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            ' Wait until the calculator accepts input, because before that its main window handle can
+            ' still be zero.
+            p.WaitForInputIdle()
+            ' HWND_TOPMOST (-1) keeps the calculator above all other windows. The flags value 3 is
+            ' SWP_NOSIZE Or SWP_NOMOVE, so the zero position and size arguments are ignored.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, 3)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
     ''' <summary>
     ''' Hiding instead of closing keeps this form's instance alive.

@@ -171,10 +171,14 @@ Partial Public Class Expo3
         p = Process.Start("calc.exe")
         ' Blocks until the calculator can take input, so that MainWindowHandle refers to its
         ' window.
-        p.WaitForInputIdle()
-        ' IntPtr(-1) is the Win32 topmost position. Flags 3 keep the current size and position, so
-        ' the four zeros are ignored.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, 3)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            p.WaitForInputIdle()
+            ' IntPtr(-1) is the Win32 topmost position. Flags 3 keep the current size and position, so
+            ' the four zeros are ignored.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, 3)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
 
     ''' <summary>
