@@ -497,7 +497,7 @@ Public Class Expo7
         Text5a.SelectionLength = 3
         Text5a.SelectionFont = New Font("MS Sans Serif", 7, FontStyle.Bold)
         Text5a.SelectionCharOffset = 4
-        Text5a.SelectionStart = 13
+        Text5a.SelectionStart = 12
         Text5a.SelectionLength = 2
         Text5a.SelectionFont = New Font("MS Sans Serif", 7, FontStyle.Bold)
         Text5a.SelectionCharOffset = 4

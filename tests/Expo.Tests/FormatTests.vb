@@ -11,6 +11,7 @@ Namespace ExpoTests
                 Tuple.Create(GetType(Expo.Expo3), "Text1", 2), Tuple.Create(GetType(Expo.Expo4), "Text1", 11),
                 Tuple.Create(GetType(Expo.Expo4), "Text1b", 12), Tuple.Create(GetType(Expo.Expo4), "Text3c", 5),
                 Tuple.Create(GetType(Expo.Expo5), "Text1", 7), Tuple.Create(GetType(Expo.Expo7), "Text5", 1),
+                Tuple.Create(GetType(Expo.Expo7), "Text5a", 12),
                 Tuple.Create(GetType(Expo.Expo8), "Text1", 6)}
             For Each fall In faelle
                 Dim seite = CType(Activator.CreateInstance(fall.Item1), Form)
