@@ -227,6 +227,7 @@ Public Class Expo2
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag2.Text = "216"
+                Eintrag2.ReadOnly = True
 
                 Loesung1a.Visible = True
                 Loesung1a.Focus()
@@ -251,6 +252,7 @@ Public Class Expo2
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag3.Text = "1000000"
+                Eintrag3.ReadOnly = True
                 Loesung1b.Visible = True
                 Loesung1b.Focus()
                 a = 1

@@ -194,11 +194,13 @@ Partial Public Class Expo8
         If e.KeyChar = Chr(13) Then
             If Eintrag4.Text = "0" Then
                 MsgBox("Richtig")
+                Eintrag4.ReadOnly = True
             ElseIf Eintrag4.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag4.Text = "0"
+                Eintrag4.ReadOnly = True
                 Loesung2.Visible = True
                 Loesung2.Focus()
                 a = 1

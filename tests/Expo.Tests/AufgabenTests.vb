@@ -36,7 +36,9 @@ Namespace ExpoTests
                               New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe1a", .Feld = "Eintrag2", .Eingabe = "83", .Meldung = "Richtig"},
                               New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe4a", .Feld = "Eintrag12", .Eingabe = "16971", .Meldung = "Richtig"},
                               New With {.Seite = GetType(Expo.Expo11), .Aufgabe = "Aufgabe6a", .Feld = "Eintrag20", .Eingabe = "2866,2", .Meldung = "Richtig"},
-                              New With {.Seite = GetType(Expo.Expo12), .Aufgabe = "Aufgabe1a", .Feld = "Eintrag3", .Eingabe = "1842", .Meldung = "Richtig"}}
+                              New With {.Seite = GetType(Expo.Expo12), .Aufgabe = "Aufgabe1a", .Feld = "Eintrag3", .Eingabe = "1842", .Meldung = "Richtig"},
+                              New With {.Seite = GetType(Expo.Expo8), .Aufgabe = "Aufgabe2", .Feld = "Eintrag4", .Eingabe = "0", .Meldung = "Richtig"},
+                              New With {.Seite = GetType(Expo.Expo2), .Aufgabe = "Aufgabe1a", .Feld = "Eintrag2", .Eingabe = "1", .Meldung = "Der Eintrag ist falsch. Die richtige Lösung wird eingetragen."}}
                 Dim seite = CType(Activator.CreateInstance(fall.Seite), Form)
                 seite.Show()
                 Application.DoEvents()
