@@ -44,7 +44,7 @@ Partial Public Class Expo8
         Text1a.SelectionCharOffset = 4
 
         Text1b.Text = "33x+1 * 91-2x = 27x "
-        Text1b.SelectionStart = 2
+        Text1b.SelectionStart = 1
         Text1b.SelectionLength = 4
         Text1b.SelectionFont = New Font("MS Sans Serif", 7.0F, FontStyle.Bold)
         Text1b.SelectionCharOffset = 4

@@ -12,7 +12,8 @@ Namespace ExpoTests
                 Tuple.Create(GetType(Expo.Expo4), "Text1b", 12), Tuple.Create(GetType(Expo.Expo4), "Text3c", 5),
                 Tuple.Create(GetType(Expo.Expo5), "Text1", 7), Tuple.Create(GetType(Expo.Expo7), "Text5", 1),
                 Tuple.Create(GetType(Expo.Expo7), "Text5a", 12),
-                Tuple.Create(GetType(Expo.Expo8), "Text1", 6)}
+                Tuple.Create(GetType(Expo.Expo8), "Text1", 6),
+                Tuple.Create(GetType(Expo.Expo8), "Text1b", 1)}
             For Each fall In faelle
                 Dim seite = CType(Activator.CreateInstance(fall.Item1), Form)
                 seite.Show()
