@@ -4,7 +4,7 @@ Namespace ExpoTests
         Public Shared Sub TestRechnerknopfStartetJeKlickEinenRechner()
             Dim inhalt = Starten()
             Dim feld = inhalt.GetType().GetField("p", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            ' The page disposes the last Process object on the next click, so only the ids are kept.
+            ' The page disposes the last Process object on the next click, so each one is looked up again by its id.
             Dim gestartet As New List(Of Process)
             Try
                 For klick = 1 To 2
