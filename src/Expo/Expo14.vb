@@ -73,10 +73,14 @@ Public Class Expo14
 
         ' WaitForInputIdle lets the calculator create its main window before that handle is read.
         p = Process.Start("calc.exe")
-        p.WaitForInputIdle()
-        ' -1 places the window topmost; SWP_NOMOVE and SWP_NOSIZE make the zero position and size
-        ' be ignored.
-        SetWindowPos(p.MainWindowHandle, -1, 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            p.WaitForInputIdle()
+            ' -1 places the window topmost; SWP_NOMOVE and SWP_NOSIZE make the zero position and size
+            ' be ignored.
+            SetWindowPos(p.MainWindowHandle, -1, 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+        End Try
 
     End Sub
 
