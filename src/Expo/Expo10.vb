@@ -199,12 +199,16 @@ Public Class Expo10
     Private Sub Rechner_Click(sender As Object, e As EventArgs)
         'Starten des Taschenrechners
         p = Process.Start("calc.exe") 'Speichert Start in einer Variabel   
-        ' MainWindowHandle can still be zero while the calculator is starting. Waiting until it is
-        ' idle gives SetWindowPos a real window.
-        p.WaitForInputIdle() 'Warte bis wirklich alles gestartet ist   
-        ' CType(-1, IntPtr) is HWND_TOPMOST, so the calculator stays above this maximized form.
-        ' With SWP_NOSIZE Or SWP_NOMOVE, the zero position and size are ignored.
-        SetWindowPos(p.MainWindowHandle, CType(-1, IntPtr), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            ' MainWindowHandle can still be zero while the calculator is starting. Waiting until it is
+            ' idle gives SetWindowPos a real window.
+            p.WaitForInputIdle() 'Warte bis wirklich alles gestartet ist   
+            ' CType(-1, IntPtr) is HWND_TOPMOST, so the calculator stays above this maximized form.
+            ' With SWP_NOSIZE Or SWP_NOMOVE, the zero position and size are ignored.
+            SetWindowPos(p.MainWindowHandle, CType(-1, IntPtr), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+        End Try
 
     End Sub
 

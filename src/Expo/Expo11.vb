@@ -156,8 +156,12 @@ Public Class Expo11
    '' Taschenrechner
    Private Sub Rechner_Click(sender As Object, e As EventArgs)
       p = System.Diagnostics.Process.Start("calc.exe")
-      p.WaitForInputIdle()
-      SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+      ' If the launched process has already exited, the window is left where it is.
+      Try
+         p.WaitForInputIdle()
+         SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+      Catch ex As InvalidOperationException
+      End Try
    End Sub
    ' Lösungeinträge Aufgaben
    Private Sub Eintrag2_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag2.KeyPress

@@ -131,8 +131,12 @@ Public Class Expo12
     End Sub
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         p = Process.Start("calc.exe")
-        p.WaitForInputIdle()
-        SetWindowPos(p.MainWindowHandle, -1, 0, 0, 0, 0, SWP_NOSIZE + SWP_NOMOVE)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            p.WaitForInputIdle()
+            SetWindowPos(p.MainWindowHandle, -1, 0, 0, 0, 0, SWP_NOSIZE + SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
 
     Private Sub Eintrag3_Keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag3.KeyPress

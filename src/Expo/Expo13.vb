@@ -164,10 +164,14 @@ Public Class Expo13
         ' WaitForInputIdle lets the calculator create its window first, because MainWindowHandle
         ' stays zero until then.
         p = System.Diagnostics.Process.Start("calc.exe")
-        p.WaitForInputIdle()
-        ' An insert-after handle of -1 is HWND_TOPMOST, so the calculator stays above this
-        ' maximized form.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            p.WaitForInputIdle()
+            ' An insert-after handle of -1 is HWND_TOPMOST, so the calculator stays above this
+            ' maximized form.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
     ''' <summary>
     ''' Only Enter (Chr(13)) triggers the check. The answer is compared as an exact string, so "20 "

@@ -166,12 +166,16 @@ Public Class Expo2
     ''' </summary>
     Private Sub Rechner_Click(sender As System.Object, e As System.EventArgs)
         p = Process.Start("calc.exe")
-        ' MainWindowHandle is only available once the process has created its window. Waiting for
-        ' input idle first keeps SetWindowPos from receiving an empty handle.
-        p.WaitForInputIdle()
-        ' -1 is HWND_TOPMOST. The X, Y, cx and cy arguments are ignored because SWP_NOMOVE and
-        ' SWP_NOSIZE are set.
-        Call SetWindowPos(p.MainWindowHandle, CType(-1, System.IntPtr), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            ' MainWindowHandle is only available once the process has created its window. Waiting for
+            ' input idle first keeps SetWindowPos from receiving an empty handle.
+            p.WaitForInputIdle()
+            ' -1 is HWND_TOPMOST. The X, Y, cx and cy arguments are ignored because SWP_NOMOVE and
+            ' SWP_NOSIZE are set.
+            Call SetWindowPos(p.MainWindowHandle, CType(-1, System.IntPtr), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
 
     ''' <summary>

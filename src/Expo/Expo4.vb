@@ -434,8 +434,12 @@ Public Class Expo4
 
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         p = Process.Start("calc.exe")                                         ' Aufruf des Rechners
-        p.WaitForInputIdle()                                                  ' warten auf Input
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            p.WaitForInputIdle()                                              ' warten auf Input
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
 
     Private Sub Eintrag1_Keypress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Eintrag1.KeyPress

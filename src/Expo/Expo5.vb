@@ -220,11 +220,15 @@ Public Class Expo5
     ''' </summary>
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         p = System.Diagnostics.Process.Start("calc.exe")
-        ' Right after Start the main window may not exist yet, so MainWindowHandle could be zero.
-        ' WaitForInputIdle waits until the process is ready for input.
-        p.WaitForInputIdle()
-        ' A value of -1 for hWndInsertAfter is HWND_TOPMOST.
-        SetWindowPos(p.MainWindowHandle, CType(-1, IntPtr), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            ' Right after Start the main window may not exist yet, so MainWindowHandle could be zero.
+            ' WaitForInputIdle waits until the process is ready for input.
+            p.WaitForInputIdle()
+            ' A value of -1 for hWndInsertAfter is HWND_TOPMOST.
+            SetWindowPos(p.MainWindowHandle, CType(-1, IntPtr), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
 
     ''' <summary>

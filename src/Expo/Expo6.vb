@@ -168,10 +168,14 @@ Partial Public Class Expo6
     ''' </summary>
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         p = Process.Start("calc.exe")
-        p.WaitForInputIdle()
-        ' New IntPtr(-1) is HWND_TOPMOST. With SWP_NOSIZE Or SWP_NOMOVE the window keeps its size
-        ' and place, so the four zero arguments are ignored and only the Z order changes.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            p.WaitForInputIdle()
+            ' New IntPtr(-1) is HWND_TOPMOST. With SWP_NOSIZE Or SWP_NOMOVE the window keeps its size
+            ' and place, so the four zero arguments are ignored and only the Z order changes.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
     ''' <summary>
     ''' The check runs only when Enter (Chr(13)) is pressed. The comparison is exact string

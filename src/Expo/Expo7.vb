@@ -196,11 +196,15 @@ Public Class Expo7
     ''' </summary>
     Private Sub Rechner_Click(ByVal sender As Object, ByVal e As System.EventArgs) 
         p = System.Diagnostics.Process.Start("calc.exe")
-        p.WaitForInputIdle() ' Dies ist ein Blockierende Befehl, der solange wartet, bis Prozeß gestartet ist
-        ' hWndInsertAfter -1 is HWND_TOPMOST, which keeps the calculator above this maximised
-        ' form. SWP_NOMOVE Or SWP_NOSIZE (value 3) makes SetWindowPos ignore the four zeros, so
-        ' only the z-order changes.
-        SetWindowPos(p.MainWindowHandle, -1, 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)  ' auch die Grösse das Rechners kann verändert werden
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            p.WaitForInputIdle() ' Dies ist ein Blockierende Befehl, der solange wartet, bis Prozeß gestartet ist
+            ' hWndInsertAfter -1 is HWND_TOPMOST, which keeps the calculator above this maximised
+            ' form. SWP_NOMOVE Or SWP_NOSIZE (value 3) makes SetWindowPos ignore the four zeros, so
+            ' only the z-order changes.
+            SetWindowPos(p.MainWindowHandle, -1, 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)  ' auch die Grösse das Rechners kann verändert werden
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
   
     ''' <summary>

@@ -155,13 +155,17 @@ Partial Public Class Expo8
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The result is kept in p so its main window can be found for the topmost call below.
         p = Diagnostics.Process.Start("calc.exe")
-        ' MainWindowHandle stays zero until the new process has created its window. Waiting until
-        ' it is idle for input gives SetWindowPos a real handle to act on.
-        p.WaitForInputIdle()
-        ' New IntPtr(-1) is HWND_TOPMOST, and flags 3 are SWP_NOSIZE or SWP_NOMOVE. That is why
-        ' the X, Y, cx and cy zeros are ignored: the calculator keeps the place and size it opened
-        ' with, but stays above all normal windows, including this form.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, 3)
+        ' If the launched process has already exited, the window is left where it is.
+        Try
+            ' MainWindowHandle stays zero until the new process has created its window. Waiting until
+            ' it is idle for input gives SetWindowPos a real handle to act on.
+            p.WaitForInputIdle()
+            ' New IntPtr(-1) is HWND_TOPMOST, and flags 3 are SWP_NOSIZE or SWP_NOMOVE. That is why
+            ' the X, Y, cx and cy zeros are ignored: the calculator keeps the place and size it opened
+            ' with, but stays above all normal windows, including this form.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, 3)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
 
     Private Sub Eintrag2_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag2.KeyPress
