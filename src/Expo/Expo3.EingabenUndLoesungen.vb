@@ -12,7 +12,7 @@ Partial Public Class Expo3
     ''' the text shifts these indices.
     ''' </summary>
     Private Sub Aufgabe9a_Click(sender As Object, e As EventArgs) Handles Aufgabe9a.Click
-        Text9a.Text = "x9 - 3x6x3 + 3x3y6 - y9 : x4 - x3y - xy3 + y4 = " & vbLf & vbLf & "= x5 + x4y + x3y2 + x3y2 - x2y3 - xy4 -        5 "
+        Text9a.Text = "x9 - 3x6y3 + 3x3y6 - y9 : x4 - x3y - xy3 + y4 = " & vbLf & vbLf & "= x5 + x4y + x3y2 + x3y2 - x2y3 - xy4 -        5 "
         Text9a.SelectionStart = 1
         Text9a.SelectionLength = 1
         ' A smaller bold font raised by 4 pixels makes the selected digit look like an exponent.

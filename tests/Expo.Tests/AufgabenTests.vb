@@ -10,6 +10,12 @@ Namespace ExpoTests
             Klicken(seite, "Aufgabe1a")
             Pruefen(Not Steuerung(seite, "Aufgabe1a").Enabled, "Aufgabe1a bleibt anklickbar")
             Pruefen(Steuerung(seite, "Eintrag2").Visible, "Eintrag2 erscheint nicht")
+            ' The numerator of Expo3's task 9a is (x3 - y3) cubed.
+            Dim expo3 = Oeffnen(Of Expo.Expo3)()
+            Klicken(expo3, "Aufgabe9a")
+            Dim text9a = Steuerung(expo3, "Text9a").Text
+            Pruefen(text9a.StartsWith("x9 - 3x6y3 + 3x3y6 - y9 :"), "Text9a: " & text9a)
+            expo3.Close()
         End Sub
 
         ''' <summary>Job 3: Enter in an answer box with the right, a wrong and no answer.</summary>
